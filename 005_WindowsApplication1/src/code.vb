@@ -1,0 +1,45 @@
+Imports MySql.Data.MySqlClient
+
+Module code
+    Friend cn As New MySqlConnection("Data Source=localhost;Database=projectleather;Uid=root;Pwd=YOUR_PASSWORD;")
+    Friend cmd As New MySqlCommand
+    Friend DA As New MySqlDataAdapter
+    Friend DS As DataSet
+    Friend mysql As String
+    Friend Sub connect_open()
+        ' The connection is shared and stays open after use; it is opened only when Closed.
+        If cn.State = ConnectionState.Closed Then cn.Open()
+    End Sub
+    ''' <summary>
+    ''' Runs whatever SQL is in mysql, so callers set it first; gives Nothing when no rows come
+    ''' back.
+    ''' </summary>
+    Friend Function cmd_excuteScalra()
+        connect_open()
+        cmd = New MySqlCommand(mysql, cn)
+        Return cmd.ExecuteScalar()
+
+    End Function
+    Friend Function cmd_excuteDataTable()
+        connect_open()
+        DA = New MySqlDataAdapter(mysql, cn)
+        DS = New DataSet
+        DA.Fill(DS, "table")
+        Return DS.Tables("table")
+    End Function
+    'message'
+    Friend Sub msg_error(text As String, Optional title As String = "ผิดพลาด")
+        MsgBox(text, MsgBoxStyle.Critical, title)
+    End Sub
+    Friend Sub msg_ok(text As String, Optional title As String = "สำเร็จ")
+        MsgBox(text, MsgBoxStyle.Information, title)
+    End Sub
+    ''' <summary>
+    ''' Returns MsgBoxResult.Yes or MsgBoxResult.No.
+    ''' </summary>
+    Friend Function confirm(text As String, Optional title As String = "ยืนยัน")
+        Return MsgBox(text, MsgBoxStyle.Question + MsgBoxStyle.YesNo, title)
+    End Function
+
+
+End Module

@@ -1,0 +1,137 @@
+Imports MySql.Data.MySqlClient
+
+Public Class frm_reportreceive
+
+
+    Private Sub frm_reportreceive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        
+
+    End Sub
+    Sub receive()
+        connect_open()
+        Dim year As String = CStr(DateTime.Now.Year)
+        mysql = "select * from add_receive where date_receive BETWEEN @date1 and @date2"
+        DA = New MySqlDataAdapter(mysql, cn)
+        ' Format puts the current year in place of the picked year, with a leading space: 5 March
+        ' picked in 2024 gives " 2024-03-05". Only month and day come from the pickers.
+        DA.SelectCommand.Parameters.AddWithValue("@date1", Format(DateTimePicker1.Value, " '" & year & "'-MM-dd"))
+        DA.SelectCommand.Parameters.AddWithValue("@date2", Format(DateTimePicker2.Value, " '" & year & "'-MM-dd"))
+        DS = New DataSet
+        DA.Fill(DS, "table")
+        On Error Resume Next
+        ' This binds the grid to the search result in place of the designer data source, so the
+        ' print page shows the last search.
+        datagrid_receive.DataSource = DS.Tables("table")
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        receive()
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        reportrecive.Show()
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim year As String = CStr(DateTime.Now.Year)
+        mysql = "select * from add_receive where date_receive BETWEEN @date1 and @date2"
+        DA = New MySqlDataAdapter(mysql, cn)
+        DA.SelectCommand.Parameters.AddWithValue("@date1", Format(DateTimePicker1.Value, " '" & year & "'-MM-dd"))
+        DA.SelectCommand.Parameters.AddWithValue("@date2", Format(DateTimePicker2.Value, " '" & year & "'-MM-dd"))
+        DS = New DataSet
+        DA.Fill(DS, "table")
+
+        For i As Integer = 0 To datagrid_receive.RowCount - 1
+
+        Next
+        'เก็บข้อมูลลง DataTable
+        Dim TableStudent As DataTable
+        TableStudent = cmd_excuteDataTable()
+
+        ' These are x positions in hundredths of an inch. Index 0 and 6 are never set, and the
+        ' date column uses intX(7) = 700.
+        Dim intX As Integer() = New Integer(8) {}
+        intX(1) = 50
+        intX(2) = 120
+        intX(3) = 250
+        intX(4) = 350
+        intX(5) = 580
+        intX(6) = 620
+        intX(7) = 700
+
+        Dim HEAD As Font = New Font("cordia new", 20, FontStyle.Bold)
+        Dim CourierNew10 As Font = New Font("cordia new", 18)
+        Dim intZ As Integer = 220
+        e.Graphics.DrawString("รายงานการรับสินค้าเข้า", New Font("cordia new", 24, FontStyle.Bold), Brushes.Red, 300, 40)
+        e.Graphics.DrawString("......................................................................................................................................................", CourierNew10, Brushes.Black, 20, 49)
+        e.Graphics.DrawLine(Pens.Black, 20, 80, 780, 80)
+        e.Graphics.DrawString("ร้านตัวอย่าง จำกัด", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 330, 90)
+        e.Graphics.DrawString("เลขที่ 1/1 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 280, 120)
+        e.Graphics.DrawString("จ.ตัวอย่าง  10000 เบอร์โทร 000-000000", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 275, 150)
+        e.Graphics.DrawLine(Pens.Black, 30, 250, 785, 250)
+        e.Graphics.DrawString("จากวันที่  " & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "  " & "ถึงวันที่  " & Format(DateTimePicker2.Value, "dd/MM/yyyy"), CourierNew10, Brushes.Black, 50, 180)
+        e.Graphics.DrawString("วันที่" + CStr(System.DateTime.Today), CourierNew10, Brushes.Black, 650, 30)
+
+        e.Graphics.DrawString("ลำดับที่", CourierNew10, Brushes.Black, intX(1), intZ)
+        e.Graphics.DrawString("เลขที่ใบสั่งผลิต", CourierNew10, Brushes.Black, intX(2), intZ)
+        e.Graphics.DrawString("รหัสสินค้า", CourierNew10, Brushes.Black, intX(3), intZ)
+        e.Graphics.DrawString("รายการ", CourierNew10, Brushes.Black, intX(4), intZ)
+        e.Graphics.DrawString("จำนวนที่รับเข้า", CourierNew10, Brushes.Black, intX(5), intZ)
+        e.Graphics.DrawString("วันที่รับเข้า", CourierNew10, Brushes.Black, intX(7), intZ)
+
+        e.Graphics.DrawRectangle(New Pen(System.Drawing.Color.Black), 30, 210, 760, 950)
+
+        ' Rows come from the grid as shown, not from the query above. Each row sits 30 units below
+        ' the last, so the first is at 250, just under the heading line.
+        For R As Integer = 0 To datagrid_receive.RowCount - 1
+            intZ = intZ + 30
+            'แปลงเป็นค่า String แล้วเก็บลงตัวแปร
+            Dim strRow As String() = New String(7) {}
+            ' Cell values are turned into strings on assignment, so the cell order must match the
+            ' grid's column order.
+            strRow(1) = datagrid_receive.Rows(R).Cells(0).Value
+            strRow(2) = datagrid_receive.Rows(R).Cells(1).Value
+            strRow(3) = datagrid_receive.Rows(R).Cells(2).Value
+            strRow(4) = datagrid_receive.Rows(R).Cells(3).Value
+            strRow(5) = datagrid_receive.Rows(R).Cells(4).Value
+            strRow(6) = datagrid_receive.Rows(R).Cells(5).Value
+
+            'พิมพ์รายการสินค้า
+            e.Graphics.DrawString(strRow(1), CourierNew10, Brushes.Black, intX(1), intZ)
+            e.Graphics.DrawString(strRow(2), CourierNew10, Brushes.Black, intX(2), intZ)
+            e.Graphics.DrawString(strRow(3), CourierNew10, Brushes.Black, intX(3), intZ)
+            e.Graphics.DrawString(strRow(4), CourierNew10, Brushes.Black, intX(4), intZ)
+            e.Graphics.DrawString(strRow(5), CourierNew10, Brushes.Black, intX(5), intZ)
+            e.Graphics.DrawString(strRow(6), CourierNew10, Brushes.Black, intX(7), intZ)
+
+        Next
+
+        ' Being Static, pageNum keeps its count for the life of the form, not per print run.
+        Static pageNum As Integer = 1
+        Dim totalPage As Integer = 5
+
+        Dim HEAD1 As Font = New Font("Arial", 48)
+        Dim PageTotal As SolidBrush = New SolidBrush(Color.Black)
+
+
+        ' HasMorePages asks for another page while pageNum is below totalPage. Each page redraws
+        ' the same rows.
+        If pageNum < totalPage Then
+            pageNum += 1
+            e.HasMorePages = True
+        End If
+
+    End Sub
+
+    Private Sub datagrid_receive_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datagrid_receive.CellContentClick
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' The preview raises PrintPage, so the page draws from the grid as it stands when this is
+        ' clicked.
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+End Class
