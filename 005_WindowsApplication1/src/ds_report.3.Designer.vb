@@ -502,43 +502,4 @@ Partial Public Class ds_report
         End Function
     End Class
     
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Partial Public Class saleRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tablesale As saleDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tablesale = CType(Me.Table,saleDataTable)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property sale_id() As Integer
-            Get
-                Return CType(Me(Me.tablesale.sale_idColumn),Integer)
-            End Get
-            Set
-                Me(Me.tablesale.sale_idColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property sale_full_id() As String
-            Get
-                Return CType(Me(Me.tablesale.sale_full_idColumn),String)
-            End Get
-            Set
-                Me(Me.tablesale.sale_full_idColumn) = value
-            End Set
-        End Property
-        
-    End Class
-    
 End Class

@@ -22,7 +22,7 @@ Public Class frm_cancel
 
         'ฝั่งนี้คือเช็คการยกเลิก
         Dim dt As DataTable
-        Dim search_text As String = MySql.Data.MySqlClient.MySqlHelper.EscapeString(txt_search_cancel.Text)
+        Dim search_text As String = Global.MySql.Data.MySqlClient.MySqlHelper.EscapeString(txt_search_cancel.Text)
         mysql = "select * from sale where sale_id like '%" & search_text & "%' or sale_full_id like '%" & search_text & "%' "
         dt = cmd_excuteDataTable()
 

@@ -58,8 +58,8 @@ Public Class frm_main
     End Sub
 
     Private Sub report_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles report_cancel.Click
-        frm_reportcancel.Show()
-        frm_reportcancel.MdiParent = Me
+        reportcancel.Show()
+        reportcancel.MdiParent = Me
     End Sub
 
     Private Sub report_customer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles report_customer.Click
@@ -81,8 +81,8 @@ Public Class frm_main
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
-        frm_reportmaterial.Show()
-        frm_reportmaterial.MdiParent = Me
+        reportmaterial.Show()
+        reportmaterial.MdiParent = Me
     End Sub
 
     Private Sub รายงานการสงผลตสนคาToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles รายงานการสงผลตสนคาToolStripMenuItem.Click

@@ -155,7 +155,7 @@ Namespace ds_reportTableAdapters
             Dim param As MySql.Data.MySqlClient.MySqlParameter = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_id"
             param.DbType = System.Data.DbType.Int32
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.Int32
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
             param.IsNullable = true
             param.SourceColumn = "cancel_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -163,7 +163,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -171,7 +171,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_sale_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_sale_full_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -179,7 +179,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_product_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -187,7 +187,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_product_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_name"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -195,7 +195,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_balance"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_balance"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -203,7 +203,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_unit"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_unit"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -211,7 +211,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_full_price"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_price"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -219,7 +219,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_customername"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_customername"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -227,7 +227,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_user_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_user_name"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -235,7 +235,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_note"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_note"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -243,7 +243,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_date"
             param.DbType = System.Data.DbType.Date
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.Date
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
             param.IsNullable = true
             param.SourceColumn = "cancel_date"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -260,77 +260,77 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_id"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_sale_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_sale_full_id"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_product_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_id"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_product_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_name"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_balance"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_balance"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_unit"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_unit"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_full_price"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_price"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_customername"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_customername"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_user_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_user_name"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_note"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_note"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_date"
             param.DbType = System.Data.DbType.Date
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.Date
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
             param.IsNullable = true
             param.SourceColumn = "cancel_date"
             Me._adapter.InsertCommand.Parameters.Add(param)
@@ -354,84 +354,84 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_id"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_sale_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_sale_full_id"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_product_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_id"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_product_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_name"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_balance"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_balance"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_unit"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_unit"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_full_price"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_price"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_customername"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_customername"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_user_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_user_name"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_note"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_note"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@cancel_date"
             param.DbType = System.Data.DbType.Date
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.Date
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
             param.IsNullable = true
             param.SourceColumn = "cancel_date"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_id"
             param.DbType = System.Data.DbType.Int32
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.Int32
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
             param.IsNullable = true
             param.SourceColumn = "cancel_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -439,7 +439,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -447,7 +447,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_sale_full_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_sale_full_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -455,7 +455,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_product_id"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_id"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -463,7 +463,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_product_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_product_name"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -471,7 +471,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_balance"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_balance"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -479,7 +479,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_unit"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_unit"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -487,7 +487,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_full_price"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_full_price"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -495,7 +495,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_customername"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_customername"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -503,7 +503,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_user_name"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_user_name"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -511,7 +511,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_note"
             param.DbType = System.Data.DbType.String
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
             param.SourceColumn = "cancel_note"
             param.SourceVersion = System.Data.DataRowVersion.Original
@@ -519,7 +519,7 @@ Namespace ds_reportTableAdapters
             param = New MySql.Data.MySqlClient.MySqlParameter
             param.ParameterName = "@Original_cancel_date"
             param.DbType = System.Data.DbType.Date
-            param.MySqlDbType = MySql.Data.MySqlClient.MySqlDbType.Date
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
             param.IsNullable = true
             param.SourceColumn = "cancel_date"
             param.SourceVersion = System.Data.DataRowVersion.Original

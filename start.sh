@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Starts the program: MariaDB up (db/setup.sh), a build, then Mono on this display (Xvfb :99
+# where there is none; look at it with a VNC or screenshot tool).
+set -euo pipefail
+cd "$(dirname "$0")"
+005_WindowsApplication1/db/setup.sh
+dotnet build 005_WindowsApplication1/src/WindowsApplication1.vbproj -o build
+if [ -z "${DISPLAY:-}" ]; then
+  export DISPLAY=:99
+  pgrep -f "Xvfb :99" >/dev/null || (Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &)
+  sleep 1
+fi
+MONO_IOMAP=all exec mono build/WindowsApplication1.exe
