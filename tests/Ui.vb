@@ -74,6 +74,28 @@ Public Module Ui
         Application.DoEvents()
     End Sub
 
+    Public Sub LogIn(username As String, password As String)
+        Forms.frm_login.Show()
+        Forms.frm_login.txt_username.Text = username
+        Forms.frm_login.txt_password.Text = password
+        Forms.frm_login.btm_login.PerformClick()
+    End Sub
+
+    ''' <summary>Raises a control's event through its protected On... method, as a user's action does.</summary>
+    Public Sub Raise(control As Control, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Clicks a button, first bringing up the tab page that holds it.</summary>
+    Public Sub Click(button As Button)
+        Dim page = button.Parent
+        While page IsNot Nothing AndAlso TypeOf page IsNot TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = page
+        button.PerformClick()
+    End Sub
+
     ''' <summary>Makes row i of a grid its current row, as a click on it does.</summary>
     Public Sub SelectRow(grid As DataGridView, i As Integer)
         grid.CurrentCell = grid.Rows(i).Cells(0)

@@ -159,7 +159,7 @@ Public Class frm_customer
             connect_open()
             mysql = " select max(customer_id) as max from customer"
             cmd = New MySql.Data.MySqlClient.MySqlCommand(mysql, cn)
-            Dim add_id As Integer = cmd.ExecuteScalar
+            Dim add_id As Integer = Val(cmd.ExecuteScalar.ToString)
             If add_id > 0 Then
                 ' For example, a max of 1005 shows 1006. A max of zero or below shows 1003.
                 txt_add_id.Text = add_id + 1

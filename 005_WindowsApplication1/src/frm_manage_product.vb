@@ -54,7 +54,7 @@ Public Class frm_manage_product
             connect_open()
             mysql = " select max(product_id) as max from product"
             cmd = New MySqlCommand(mysql, cn)
-            Dim id As Integer = cmd.ExecuteScalar
+            Dim id As Integer = Val(cmd.ExecuteScalar.ToString)
             If id > 0 Then
                 txt_add_id.Text = id + 1
             Else
