@@ -4,6 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 005_WindowsApplication1/db/setup.sh
+005_WindowsApplication1/setup-printer.sh
 dotnet build 005_WindowsApplication1/src/WindowsApplication1.vbproj -o build
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:99

@@ -4,6 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 005_WindowsApplication1/db/setup.sh
+005_WindowsApplication1/setup-printer.sh
 dotnet build tests/WindowsApplication1.Tests.vbproj
 dotnet build 004_AxCrystalPrintControlLib/tests/AxCrystalPrintControlLib.Tests.csproj
 runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe

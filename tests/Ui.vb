@@ -3,7 +3,8 @@ Imports System.Threading
 Imports MySql.Data.MySqlClient
 
 ' All test bodies run on one thread: My.Forms keeps a default instance of each form per thread.
-' Message boxes are answered from a timer that ticks inside their modal loop.
+' Dialogs (message boxes, print previews) are recorded and answered from a timer that ticks inside
+' their modal loop.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Module Ui
@@ -30,12 +31,12 @@ Public Module Ui
     End Function
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Messages.Add(f.Text & ": " & CStr(text?.GetValue(f)))
-                f.DialogResult = Answer
-            End If
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Modal).ToList()
+            Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim preview = TryCast(f, PrintPreviewDialog)
+            preview?.PrintPreviewControl.Refresh()
+            Messages.Add(f.Text & ": " & If(text Is Nothing, f.GetType().Name, CStr(text.GetValue(f))))
+            f.DialogResult = If(preview Is Nothing, Answer, DialogResult.Cancel)
         Next
     End Sub
 
@@ -85,6 +86,11 @@ Public Module Ui
     Public Sub Raise(control As Control, method As String, e As EventArgs)
         control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
     End Sub
+
+    ''' <summary>A form's control or component by its name (WithEvents members are Friend).</summary>
+    Public Function Member(owner As Object, name As String) As Object
+        Return owner.GetType().GetProperty(name, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(owner)
+    End Function
 
     ''' <summary>Clicks a button, first bringing up the tab page that holds it.</summary>
     Public Sub Click(button As Button)

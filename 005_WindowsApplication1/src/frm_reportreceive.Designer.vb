@@ -159,10 +159,10 @@ Partial Class frm_reportreceive
         '
         Me.datagrid_receive.AllowUserToDeleteRows = False
         Me.datagrid_receive.AutoGenerateColumns = False
-        Me.datagrid_receive.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.datagrid_receive.BackgroundColor = System.Drawing.SystemColors.ActiveBorder
         Me.datagrid_receive.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.datagrid_receive.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ReceiveidDataGridViewTextBoxColumn, Me.StockidDataGridViewTextBoxColumn, Me.ProductidDataGridViewTextBoxColumn, Me.ProductnameDataGridViewTextBoxColumn, Me.ReceiveorderDataGridViewTextBoxColumn, Me.DatereceiveDataGridViewTextBoxColumn})
+        Me.datagrid_receive.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.datagrid_receive.DataSource = Me.AddreceiveBindingSource1
         Me.datagrid_receive.Location = New System.Drawing.Point(69, 145)
         Me.datagrid_receive.Name = "datagrid_receive"

@@ -47,7 +47,7 @@ Public Class frm_reportreceive
         Next
         'เก็บข้อมูลลง DataTable
         Dim TableStudent As DataTable
-        TableStudent = cmd_excuteDataTable()
+        TableStudent = DS.Tables("table")
 
         ' These are x positions in hundredths of an inch. Index 0 and 6 are never set, and the
         ' date column uses intX(7) = 700.

@@ -198,9 +198,9 @@ Partial Class frm_reportstock
         '
         Me.datagrid_stock.AllowUserToDeleteRows = False
         Me.datagrid_stock.AutoGenerateColumns = False
-        Me.datagrid_stock.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.datagrid_stock.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.datagrid_stock.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AddstockidDataGridViewTextBoxColumn, Me.AddstockproductidDataGridViewTextBoxColumn, Me.AddstocknameDataGridViewTextBoxColumn, Me.AddstockpriceDataGridViewTextBoxColumn, Me.AddstockorderDataGridViewTextBoxColumn, Me.AddstockdateDataGridViewTextBoxColumn})
+        Me.datagrid_stock.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.datagrid_stock.DataSource = Me.AddstockBindingSource
         Me.datagrid_stock.Location = New System.Drawing.Point(71, 144)
         Me.datagrid_stock.Name = "datagrid_stock"

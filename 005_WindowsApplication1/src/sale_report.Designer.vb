@@ -179,9 +179,9 @@ Partial Class sale_report
         '
         Me.datagrid_bbb.AllowUserToDeleteRows = False
         Me.datagrid_bbb.AutoGenerateColumns = False
-        Me.datagrid_bbb.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.datagrid_bbb.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.datagrid_bbb.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SaleidDataGridViewTextBoxColumn, Me.SalefullidDataGridViewTextBoxColumn, Me.ProductidDataGridViewTextBoxColumn, Me.ProductnameDataGridViewTextBoxColumn, Me.ProductbalanceDataGridViewTextBoxColumn, Me.ProducttotalDataGridViewTextBoxColumn, Me.UseridDataGridViewTextBoxColumn, Me.CustomernameDataGridViewTextBoxColumn, Me.DatesaleDataGridViewTextBoxColumn, Me.VatDataGridViewTextBoxColumn})
+        Me.datagrid_bbb.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.datagrid_bbb.DataSource = Me.saleBindingSource
         Me.datagrid_bbb.Location = New System.Drawing.Point(35, 117)
         Me.datagrid_bbb.Name = "datagrid_bbb"
