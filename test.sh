@@ -13,6 +13,6 @@ display=(); [ -n "${DISPLAY:-}" ] || display=(xvfb-run -a -s "-screen 0 1280x102
 status=0
 "${display[@]}" mono "$runner" tests/bin/Debug/net48/WindowsApplication1.Tests.dll \
   004_AxCrystalPrintControlLib/tests/bin/Debug/net48/AxCrystalPrintControlLib.Tests.dll | tee test-output.log || status=$?
-awk '/Total: [0-9]+, Errors/ { gsub(",", ""); t += $3; e += $5; f += $7; s += $9 }
+awk '/Total: +[0-9]+, Errors/ { gsub(",", ""); t += $3; e += $5; f += $7; s += $9 }
      END { printf "%d passed, %d failed, %d skipped\n", t - e - f - s, e + f, s }' test-output.log
 exit $status
