@@ -122,6 +122,7 @@ Partial Class frm_reportreceive
         '
         'DateTimePicker2
         '
+        Me.DateTimePicker2.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker2.Location = New System.Drawing.Point(189, 26)
         Me.DateTimePicker2.Name = "DateTimePicker2"
@@ -130,6 +131,7 @@ Partial Class frm_reportreceive
         '
         'DateTimePicker1
         '
+        Me.DateTimePicker1.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Location = New System.Drawing.Point(52, 26)
         Me.DateTimePicker1.Name = "DateTimePicker1"

@@ -113,6 +113,7 @@ Partial Class sale_report
         '
         'DateTimePicker2
         '
+        Me.DateTimePicker2.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker2.Location = New System.Drawing.Point(179, 19)
         Me.DateTimePicker2.Name = "DateTimePicker2"
@@ -140,6 +141,7 @@ Partial Class sale_report
         '
         'DateTimePicker1
         '
+        Me.DateTimePicker1.CustomFormat = "dd/MM/yyyy"
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Location = New System.Drawing.Point(46, 19)
         Me.DateTimePicker1.Name = "DateTimePicker1"
