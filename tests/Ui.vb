@@ -70,11 +70,6 @@ Public Module Ui
         End Get
     End Property
 
-    ''' <summary>Lets the forms handle pending events (bindings, layout).</summary>
-    Public Sub Pump()
-        Application.DoEvents()
-    End Sub
-
     Public Sub LogIn(username As String, password As String)
         Forms.frm_login.Show()
         Forms.frm_login.txt_username.Text = username
