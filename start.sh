@@ -14,4 +14,6 @@ if [ -z "${DISPLAY:-}" ]; then
   sleep 1
   pgrep -x openbox >/dev/null || (openbox >/dev/null 2>&1 &)
 fi
+# Thai text on the forms: fonts.conf maps Microsoft Sans Serif to Waree.
+export FONTCONFIG_FILE="$PWD/fonts.conf"
 MONO_IOMAP=all exec mono build/WindowsApplication1.exe

@@ -21,29 +21,30 @@ Public Class frm_main
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        ' Each screen is shown first, then attached as a child so it stays inside this MDI window.
-        frm_customer.Show()
+        ' Each screen is made a child of this MDI window before it is shown; shown first, it loses
+        ' the keyboard of its focused box under Mono when its window is re-created as a child.
         frm_customer.MdiParent = Me
+        frm_customer.Show()
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        sale_report.Show()
         sale_report.MdiParent = Me
+        sale_report.Show()
     End Sub
 
     Private Sub TestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestToolStripMenuItem.Click
-        frm_manage_product.Show()
         frm_manage_product.MdiParent = Me
+        frm_manage_product.Show()
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        frm_sale.Show()
         frm_sale.MdiParent = Me
+        frm_sale.Show()
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        frm_stock.Show()
         frm_stock.MdiParent = Me
+        frm_stock.Show()
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
@@ -53,13 +54,13 @@ Public Class frm_main
             code.msg_error("ไม่สามารถใช้งานได้กรุณาติดต่อ ผู้ดูแลระบบ", "ผิดพลาด")
             Exit Sub
         End If
-        frm_user.Show()
         frm_user.MdiParent = Me
+        frm_user.Show()
     End Sub
 
     Private Sub report_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles report_cancel.Click
-        reportcancel.Show()
         reportcancel.MdiParent = Me
+        reportcancel.Show()
     End Sub
 
     Private Sub report_customer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles report_customer.Click
@@ -72,8 +73,8 @@ Public Class frm_main
     End Sub
 
     Private Sub cancel_product_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancel_product.Click
-        frm_cancel.Show()
         frm_cancel.MdiParent = Me
+        frm_cancel.Show()
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
@@ -81,17 +82,17 @@ Public Class frm_main
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
-        reportmaterial.Show()
         reportmaterial.MdiParent = Me
+        reportmaterial.Show()
     End Sub
 
     Private Sub รายงานการสงผลตสนคาToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles รายงานการสงผลตสนคาToolStripMenuItem.Click
-        frm_reportstock.Show()
         frm_reportstock.MdiParent = Me
+        frm_reportstock.Show()
     End Sub
 
     Private Sub รายงานการรบสนคาเขาToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles รายงานการรบสนคาเขาToolStripMenuItem.Click
-        frm_reportreceive.Show()
         frm_reportreceive.MdiParent = Me
+        frm_reportreceive.Show()
     End Sub
 End Class
