@@ -27,6 +27,17 @@ Module code
         DA.Fill(DS, "table")
         Return DS.Tables("table")
     End Function
+    ''' <summary>
+    ''' The product list of the sale and stock screens, with Thai column titles.
+    ''' </summary>
+    Friend Sub show_products(grid As DataGridView)
+        mysql = "SELECT product_id,product_name,product_price,product_balance FROM product "
+        grid.DataSource = cmd_excuteDataTable()
+        Dim header() As String = {"รหัสสินค้า", "ชื่อสินค้า", "ราคา", "จำนวนคงเหลือ"}
+        For i As Integer = 0 To grid.ColumnCount - 1
+            grid.Columns(i).HeaderText = header(i)
+        Next
+    End Sub
     'message'
     Friend Sub msg_error(text As String, Optional title As String = "ผิดพลาด")
         MsgBox(text, MsgBoxStyle.Critical, title)

@@ -5,16 +5,7 @@ Public Class frm_sale
         refresh_product()
     End Sub
     Sub refresh_product()
-        connect_open()
-        mysql = "SELECT product_id,product_name,product_price,product_balance FROM product "
-        DA = New MySqlDataAdapter(mysql, cn)
-        DS = New DataSet
-        DA.Fill(DS, "table")
-        datagrid_product.DataSource = DS.Tables("table")
-        Dim header() As String = {"รหัสสินค้า", "ชื่อสินค้า", "ราคา", "จำนวนคงเหลือ"}
-        For i As Integer = 0 To datagrid_product.ColumnCount - 1
-            datagrid_product.Columns(i).HeaderText = header(i)
-        Next
+        show_products(datagrid_product)
     End Sub
 
     Private Sub datagrid_product_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datagrid_product.CellDoubleClick

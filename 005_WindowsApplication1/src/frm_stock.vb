@@ -7,28 +7,15 @@ Public Class frm_stock
         alert()
     End Sub
     Sub re_product()
-        connect_open()
-        mysql = "SELECT product_id,product_name,product_price,product_balance FROM product "
-        DA = New MySqlDataAdapter(mysql, cn)
-        DS = New DataSet
-        DA.Fill(DS, "table")
-        datagrid_product.DataSource = DS.Tables("table")
-        Dim header() As String = {"รหัสสินค้า", "ชื่อสินค้า", "ราคา", "จำนวนคงเหลือ"}
-        For i As Integer = 0 To datagrid_product.ColumnCount - 1
-            datagrid_product.Columns(i).HeaderText = header(i)
-        Next
+        show_products(datagrid_product)
     End Sub
     ''' <summary>
     ''' The pending production orders; column 0 is add_stock_full_id, which frm_add_order
     ''' deletes once the order is received.
     ''' </summary>
     Sub search_order()
-        connect_open()
         mysql = "SELECT add_stock_full_id,add_stock_id,add_stock_product_id,add_stock_name,add_stock_order,add_stock_date FROM add_stock "
-        DA = New MySqlDataAdapter(mysql, cn)
-        DS = New DataSet
-        DA.Fill(DS, "table")
-        datagrid_view_order.DataSource = DS.Tables("table")
+        datagrid_view_order.DataSource = cmd_excuteDataTable()
         Dim header() As String = {"ลำดับ", "เลขที่ใบสั่งผลิต", "รหัสสินค้า", "ชื่อสินค้า", "จำนวนที่สั่ง", "วันที่สั่งผลิต"}
         For i As Integer = 0 To datagrid_view_order.ColumnCount - 1
             datagrid_view_order.Columns(i).HeaderText = header(i)
