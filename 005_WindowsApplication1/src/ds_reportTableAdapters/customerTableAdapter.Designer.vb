@@ -128,6 +128,7 @@ Namespace ds_reportTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "customer"
             tableMapping.ColumnMappings.Add("customer_id", "customer_id")
+            tableMapping.ColumnMappings.Add("customer_member", "customer_member")
             tableMapping.ColumnMappings.Add("customer_sname", "customer_sname")
             tableMapping.ColumnMappings.Add("customer_name", "customer_name")
             tableMapping.ColumnMappings.Add("customer_add", "customer_add")
@@ -351,8 +352,8 @@ Namespace ds_reportTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT customer_id, customer_sname, customer_name, customer_add, customer_tel FR"& _ 
-                "OM customer"
+            Me._commandCollection(0).CommandText = "SELECT customer_id, customer_member, customer_sname, customer_name, customer_add, "& _ 
+                "customer_tel FROM customer"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
