@@ -14,36 +14,49 @@ Public Class frm_add_order
         n_product_id = Me.lbl_product.Text
         n_product_name = Me.lbl_name.Text
         n_receive_order = Me.txt_full_order.Text
+        Dim n_qty As Decimal
+        If Not Decimal.TryParse(n_receive_order, Globalization.NumberStyles.AllowDecimalPoint, Globalization.CultureInfo.InvariantCulture, n_qty) Then
+            Call msg_error("กรุณากรอกจำนวนให้ถูกต้อง", "ผิดพลาด")
+            Exit Sub
+        End If
         ' The date is built without zero padding, so month 3 and day 7 give year/3/7.
         Dim date1 As String = Date.Now.Year & "/" & Date.Now.Month & "/" & Date.Now.Day
+        Dim tr As MySql.Data.MySqlClient.MySqlTransaction = cn.BeginTransaction()
         mysql = " insert into add_receive(stock_id, product_id, product_name, receive_order, date_receive) " & _
                 "values(@stock_id, @product_id, @product_name, @receive_order, @date_receive)"
         cmd = New MySql.Data.MySqlClient.MySqlCommand(mysql, cn)
         With cmd
             .Parameters.Clear()
+            .Transaction = tr
             .Parameters.AddWithValue("stock_id", n_stock_id)
             .Parameters.AddWithValue("product_id", n_product_id)
             .Parameters.AddWithValue("product_name", n_product_name)
             .Parameters.AddWithValue("receive_order", n_receive_order)
             .Parameters.AddWithValue("date_receive", date1)
         End With
-        ' Each of the three statements runs whatever the result of the one before it.
+        ' The insert and the balance update are committed together; the delete runs only after both succeed.
         If cmd.ExecuteNonQuery >= 1 Then
-            Call msg_ok("เพิ่มข้อมูลสำเร็จ", "สำเร็จ")
         Else
             Call msg_error("เพิ่มข้อมูลไม่สำเร็จ", "ผิดพลาด")
+            tr.Rollback()
+            Exit Sub
         End If
 
         mysql = "update product set product_balance=product_balance+@receive_order where product_id=@product_id"
         cmd = New MySql.Data.MySqlClient.MySqlCommand(mysql, cn)
         With cmd
             .Parameters.Clear()
+            .Transaction = tr
             .Parameters.AddWithValue("receive_order", txt_full_order.Text)
             .Parameters.AddWithValue("product_id", lbl_product.Text)
         End With
         If cmd.ExecuteNonQuery >= 1 Then
+            tr.Commit()
+            Call msg_ok("เพิ่มข้อมูลสำเร็จ", "สำเร็จ")
         Else
             Call msg_error("แก้ไขข้อมูลไม่สำเร็จ", "ผิดพลาด")
+            tr.Rollback()
+            Exit Sub
         End If
 
         ' The order to delete comes from the row currently selected in frm_stock's grid, column 0,
