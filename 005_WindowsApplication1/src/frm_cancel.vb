@@ -53,8 +53,8 @@ Public Class frm_cancel
         Dim i As Integer
         Dim net As Double = 0
         For i = 0 To datagrid_cancel.Rows.Count - 1
-            ' CInt rounds each price to a whole number before it is added, so 12.75 counts as 13.
-            net += CInt(datagrid_cancel.Rows(i).Cells(5).Value)
+            ' CDbl keeps the fractional part of each price, so 12.75 counts as 12.75.
+            net += CDbl(datagrid_cancel.Rows(i).Cells(5).Value)
         Next
         txt_total_cancel.Text = net.ToString("#,##0.00")
     End Sub
@@ -125,12 +125,12 @@ Public Class frm_cancel
 
                 ' Month and day are not zero-padded, so March 5th gives year/3/5.
                 date_bill = Date.Now.Year & "/" & Date.Now.Month & "/" & Date.Now.Day
-                If i = datagrid_cancel.RowCount - 1 Then
+                If cmd.Parameters.Count = 0 Then
                     ' All rows go into one multi-row insert. Row 2, column 10 is bound as @v2_10.
-                    ' Only the last row has no trailing comma.
+                    ' Every row after the first is preceded by a comma.
                     mysql &= String.Format("(@v{0}_0,@v{0}_1,@v{0}_2,@v{0}_3,@v{0}_4,@v{0}_5,@v{0}_6,@v{0}_7,@v{0}_8,@v{0}_9,@v{0}_10)", i)
                 Else
-                    mysql &= String.Format("(@v{0}_0,@v{0}_1,@v{0}_2,@v{0}_3,@v{0}_4,@v{0}_5,@v{0}_6,@v{0}_7,@v{0}_8,@v{0}_9,@v{0}_10) ,", i)
+                    mysql &= String.Format(" ,(@v{0}_0,@v{0}_1,@v{0}_2,@v{0}_3,@v{0}_4,@v{0}_5,@v{0}_6,@v{0}_7,@v{0}_8,@v{0}_9,@v{0}_10)", i)
 
                 End If
                 values = New String() {txt_cancel_id.Text, pid, pname, amount, num, unit, price, txt_cancel_customername.Text, txt_cancel_user.Text, txt_cancel_note.Text, date_bill}
@@ -141,7 +141,7 @@ Public Class frm_cancel
             Next
 
             cmd.CommandText = mysql
-            If cmd.ExecuteNonQuery = 0 Then
+            If cmd.Parameters.Count = 0 OrElse cmd.ExecuteNonQuery = 0 Then
                 msg_error("ไม่สามารถบันทึกได้", "ผิดพลาด")
             Else
                 msg_ok("บันทึกสำเร็จ", "สำเร็จ")
@@ -154,20 +154,20 @@ Public Class frm_cancel
             'คืนค่าสต๊อกเมื่อยกเลิกบิล
 
             Dim sale_full_id As Object = Nothing
-            ' The delete runs once, after this loop, with the receipt number from the last row in
-            ' the grid. Every sale row carrying that number is removed.
+            ' The delete runs for each row in the grid, with that row's receipt number.
+            ' Every sale row carrying that number is removed.
             For i = 0 To datagrid_cancel.RowCount - 1
                 If Not datagrid_cancel.Rows(i).IsNewRow Then
 
                     mysql = "delete from sale where sale_full_id = @sale_full_id"
                     sale_full_id = datagrid_cancel.Rows(i).Cells(0).Value
+                    cmd = New MySql.Data.MySqlClient.MySqlCommand(mysql, cn)
+                    cmd.Parameters.AddWithValue("@sale_full_id", sale_full_id)
+                    If cmd.ExecuteNonQuery >= 1 Then
+                    Else
+                    End If
                 End If
             Next
-            cmd = New MySql.Data.MySqlClient.MySqlCommand(mysql, cn)
-            cmd.Parameters.AddWithValue("@sale_full_id", sale_full_id)
-            If cmd.ExecuteNonQuery >= 1 Then
-            Else
-            End If
             datagrid_cancel.DataSource = Nothing
         End If
     End Sub
