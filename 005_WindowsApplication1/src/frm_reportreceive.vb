@@ -1,6 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 Public Class frm_reportreceive
+    Private printRow As Integer = 0
 
 
     Private Sub frm_reportreceive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -9,13 +10,12 @@ Public Class frm_reportreceive
     End Sub
     Sub receive()
         connect_open()
-        Dim year As String = CStr(DateTime.Now.Year)
         mysql = "select * from add_receive where date_receive BETWEEN @date1 and @date2"
         DA = New MySqlDataAdapter(mysql, cn)
-        ' Format puts the current year in place of the picked year, with a leading space: 5 March
-        ' picked in 2024 gives " 2024-03-05". Only month and day come from the pickers.
-        DA.SelectCommand.Parameters.AddWithValue("@date1", Format(DateTimePicker1.Value, " '" & year & "'-MM-dd"))
-        DA.SelectCommand.Parameters.AddWithValue("@date2", Format(DateTimePicker2.Value, " '" & year & "'-MM-dd"))
+        ' The year goes in as a literal from each picker's Year, which is Gregorian like the stored
+        ' dates also under a Thai Buddhist calendar: 5 March 2023 is sent as " 2023-03-05".
+        DA.SelectCommand.Parameters.AddWithValue("@date1", Format(DateTimePicker1.Value, " '" & DateTimePicker1.Value.Year & "'-MM-dd"))
+        DA.SelectCommand.Parameters.AddWithValue("@date2", Format(DateTimePicker2.Value, " '" & DateTimePicker2.Value.Year & "'-MM-dd"))
         DS = New DataSet
         DA.Fill(DS, "table")
         On Error Resume Next
@@ -63,12 +63,14 @@ Public Class frm_reportreceive
         Dim HEAD As Font = New Font("cordia new", 20, FontStyle.Bold)
         Dim CourierNew10 As Font = New Font("cordia new", 18)
         Dim intZ As Integer = 220
-        e.Graphics.DrawString("รายงานการรับสินค้าเข้า", New Font("cordia new", 24, FontStyle.Bold), Brushes.Red, 300, 40)
+        Dim TitleFont As Font = New Font("cordia new", 24, FontStyle.Bold)
+        Dim ShopFont As Font = New Font("cordia new", 18, FontStyle.Bold)
+        e.Graphics.DrawString("รายงานการรับสินค้าเข้า", TitleFont, Brushes.Red, 300, 40)
         e.Graphics.DrawString("......................................................................................................................................................", CourierNew10, Brushes.Black, 20, 49)
         e.Graphics.DrawLine(Pens.Black, 20, 80, 780, 80)
-        e.Graphics.DrawString("ร้านตัวอย่าง จำกัด", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 330, 90)
-        e.Graphics.DrawString("เลขที่ 1/1 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 280, 120)
-        e.Graphics.DrawString("จ.ตัวอย่าง  10000 เบอร์โทร 000-000000", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 275, 150)
+        e.Graphics.DrawString("ร้านตัวอย่าง จำกัด", ShopFont, Brushes.Black, 330, 90)
+        e.Graphics.DrawString("เลขที่ 1/1 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", ShopFont, Brushes.Black, 280, 120)
+        e.Graphics.DrawString("จ.ตัวอย่าง  10000 เบอร์โทร 000-000000", ShopFont, Brushes.Black, 275, 150)
         e.Graphics.DrawLine(Pens.Black, 30, 250, 785, 250)
         e.Graphics.DrawString("จากวันที่  " & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "  " & "ถึงวันที่  " & Format(DateTimePicker2.Value, "dd/MM/yyyy"), CourierNew10, Brushes.Black, 50, 180)
         e.Graphics.DrawString("วันที่" + CStr(System.DateTime.Today), CourierNew10, Brushes.Black, 650, 30)
@@ -80,11 +82,14 @@ Public Class frm_reportreceive
         e.Graphics.DrawString("จำนวนที่รับเข้า", CourierNew10, Brushes.Black, intX(5), intZ)
         e.Graphics.DrawString("วันที่รับเข้า", CourierNew10, Brushes.Black, intX(7), intZ)
 
-        e.Graphics.DrawRectangle(New Pen(System.Drawing.Color.Black), 30, 210, 760, 950)
+        Using BoxPen As Pen = New Pen(System.Drawing.Color.Black)
+            e.Graphics.DrawRectangle(BoxPen, 30, 210, 760, 950)
+        End Using
 
         ' Rows come from the grid as shown, not from the query above. Each row sits 30 units below
         ' the last, so the first is at 250, just under the heading line.
-        For R As Integer = 0 To datagrid_receive.RowCount - 1
+        For R As Integer = printRow To datagrid_receive.RowCount - 1
+            If intZ + 30 + CourierNew10.GetHeight(e.Graphics) > 210 + 950 Then Exit For
             intZ = intZ + 30
             'แปลงเป็นค่า String แล้วเก็บลงตัวแปร
             Dim strRow As String() = New String(7) {}
@@ -104,10 +109,11 @@ Public Class frm_reportreceive
             e.Graphics.DrawString(strRow(4), CourierNew10, Brushes.Black, intX(4), intZ)
             e.Graphics.DrawString(strRow(5), CourierNew10, Brushes.Black, intX(5), intZ)
             e.Graphics.DrawString(strRow(6), CourierNew10, Brushes.Black, intX(7), intZ)
+            printRow = R + 1
 
         Next
 
-        ' Being Static, pageNum keeps its count for the life of the form, not per print run.
+        ' Being Static, pageNum keeps its count across pages and is set back to 1 when a print run ends.
         Static pageNum As Integer = 1
         Dim totalPage As Integer = 5
 
@@ -115,13 +121,22 @@ Public Class frm_reportreceive
         Dim PageTotal As SolidBrush = New SolidBrush(Color.Black)
 
 
-        ' HasMorePages asks for another page while pageNum is below totalPage. Each page redraws
-        ' the same rows.
-        If pageNum < totalPage Then
+        ' HasMorePages asks for another page while grid rows remain to be printed. Each page
+        ' carries on from the row after the last one printed.
+        If printRow < datagrid_receive.RowCount Then
             pageNum += 1
             e.HasMorePages = True
+        Else
+            pageNum = 1
+            printRow = 0
         End If
 
+        HEAD.Dispose()
+        CourierNew10.Dispose()
+        TitleFont.Dispose()
+        ShopFont.Dispose()
+        HEAD1.Dispose()
+        PageTotal.Dispose()
     End Sub
 
     Private Sub datagrid_receive_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datagrid_receive.CellContentClick
