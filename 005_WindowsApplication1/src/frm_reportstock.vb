@@ -3,15 +3,15 @@ Public Class frm_reportstock
     Public Sub stock()
         Call connect_open()
 
-        ' The picked month and day are kept, but the year is always the current one. The quoted
-        ' year is a literal in the format, and each value starts with a space.
-        Dim yearfrom As String = DateTime.Now.Year
+        ' The year goes in as a literal from each picker's Year, which is Gregorian like the stored
+        ' dates also where Windows formats dates in the Thai Buddhist calendar; each value starts
+        ' with a space.
 
         'เลือกทั้งเเสดง datagridview
         mysql = "select add_stock_id,add_stock_product_id,add_stock_name,add_stock_price,add_stock_order,add_stock_date from add_stock where add_stock_date BETWEEN @startday and @endday"
         DA = New MySqlDataAdapter(mysql, cn)
-        DA.SelectCommand.Parameters.AddWithValue("@startday", Format(DateTimePicker1.Value, " '" & yearfrom & "'-MM-dd"))
-        DA.SelectCommand.Parameters.AddWithValue("@endday", Format(DateTimePicker2.Value, " '" & yearfrom & "'-MM-dd"))
+        DA.SelectCommand.Parameters.AddWithValue("@startday", Format(DateTimePicker1.Value, " '" & DateTimePicker1.Value.Year & "'-MM-dd"))
+        DA.SelectCommand.Parameters.AddWithValue("@endday", Format(DateTimePicker2.Value, " '" & DateTimePicker2.Value.Year & "'-MM-dd"))
         DS = New DataSet()
         ' The grid is bound to this table, not to the designer's BindingSource. Columns still
         ' match because their DataPropertyName values equal the selected column names.
@@ -75,38 +75,41 @@ Public Class frm_reportstock
         Dim font As Font
         Dim font1 As Font = New Font("cordia new", 20, FontStyle.Bold)
         font = New Font("cordia new", 18)
+        Dim fontTitle As Font = New Font("cordia new", 24, FontStyle.Bold)
+        Dim fontBold As Font = New Font("cordia new", 18, FontStyle.Bold)
 
         ' The header row sits at 220, and each data row adds 30, so row n is drawn at 220 + 30n.
         Dim lineheight As Integer = 220
         '####popup หัวตาราง####*******
 
-        e.Graphics.DrawString("รายงานการสั่งผลิตสินค้า", New Font("cordia new", 24, FontStyle.Bold), Brushes.Red, 300, 40)
+        e.Graphics.DrawString("รายงานการสั่งผลิตสินค้า", fontTitle, Brushes.Red, 300, 40)
         e.Graphics.DrawString("......................................................................................................................................................", font, Brushes.Black, 20, 49)
         e.Graphics.DrawLine(Pens.Black, 20, 80, 780, 80)
-        e.Graphics.DrawString("ร้านobdetixเครื่องหนัง", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 330, 90)
-        e.Graphics.DrawString("เลขที่ 12/3 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 280, 120)
-        e.Graphics.DrawString("จ.ตัวอย่าง  10000 เบอร์โทร 000-000000", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 275, 150)
+        e.Graphics.DrawString("ร้านobdetixเครื่องหนัง", fontBold, Brushes.Black, 330, 90)
+        e.Graphics.DrawString("เลขที่ 12/3 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", fontBold, Brushes.Black, 280, 120)
+        e.Graphics.DrawString("จ.ตัวอย่าง  10000 เบอร์โทร 000-000000", fontBold, Brushes.Black, 275, 150)
         e.Graphics.DrawLine(Pens.Black, 50, 250, 790, 250)
 
 
         e.Graphics.DrawString("จากวันที่  " & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "  ถึงวันที่  " & Format(DateTimePicker2.Value, "dd/MM/yyyy"), font, Brushes.Black, 50, 180)
         e.Graphics.DrawString("วันที่" & Date.Today, font, Brushes.Black, 650, 20)
 
-        e.Graphics.DrawString("เลขที่สั่งผลิตสินค้า", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, X(1), lineheight)
-        e.Graphics.DrawString("รหัสสินค้า", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, X(2), lineheight)
-        e.Graphics.DrawString("รายการสินค้า", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, X(3), lineheight)
+        e.Graphics.DrawString("เลขที่สั่งผลิตสินค้า", fontBold, Brushes.Black, X(1), lineheight)
+        e.Graphics.DrawString("รหัสสินค้า", fontBold, Brushes.Black, X(2), lineheight)
+        e.Graphics.DrawString("รายการสินค้า", fontBold, Brushes.Black, X(3), lineheight)
 
-        e.Graphics.DrawString("ราคา/หน่วย", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, X(4), lineheight)
-        e.Graphics.DrawString("จำนวนที่สั่ง", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, X(5), lineheight)
-        e.Graphics.DrawString("วันที่สั่งผลิต", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, X(7), lineheight)
+        e.Graphics.DrawString("ราคา/หน่วย", fontBold, Brushes.Black, X(4), lineheight)
+        e.Graphics.DrawString("จำนวนที่สั่ง", fontBold, Brushes.Black, X(5), lineheight)
+        e.Graphics.DrawString("วันที่สั่งผลิต", fontBold, Brushes.Black, X(7), lineheight)
 
         e.Graphics.DrawString("ราคารวมทั้งหมด:  " & txt.Text & "  บาท", font1, Brushes.Black, 450, 1100)
-        e.Graphics.DrawRectangle(New Pen(System.Drawing.Color.Black), 50, 210, 750, 950)
+        e.Graphics.DrawRectangle(Pens.Black, 50, 210, 750, 950)
         e.Graphics.DrawLine(Pens.Black, 50, 1095, 790, 1095)
 
         Dim x0 As Integer = datagrid_stock.RowCount - 1
         Dim a As Integer
-        For a = 0 To x0
+        For a = printRow To x0
+            If lineheight + 30 > 1065 Then Exit For
             lineheight += 30
             Dim S(7) As String
 
@@ -125,16 +128,29 @@ Public Class frm_reportstock
             e.Graphics.DrawString(S(6), font, Brushes.Black, X(7), lineheight)
 
         Next
+        printRow = a
         ' เพิ่มหน้า
         Static _h As Integer = 1
         Dim f As Font = New Font("Arial", 48)
         Dim b As SolidBrush = New SolidBrush(Color.Black)
-        ' _h is Static, so it keeps its value across pages and later print runs. The first run
-        ' gives five identical pages, and later runs stop after one.
-        If _h < 5 Then
+        ' _h is Static, so it keeps its value across pages and later print runs. Another page
+        ' follows while grid rows remain.
+        If printRow <= x0 Then
             _h += 1
             e.HasMorePages = True
         End If
+        font.Dispose()
+        font1.Dispose()
+        fontTitle.Dispose()
+        fontBold.Dispose()
+        f.Dispose()
+        b.Dispose()
+    End Sub
+
+    Private printRow As Integer = 0
+
+    Private Sub PrintDocument1_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        printRow = 0
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
