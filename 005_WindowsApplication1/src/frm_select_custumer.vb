@@ -11,8 +11,8 @@ Public Class frm_select_custumer
     End Sub
     Sub load_customer()
         connect_open()
-        ' SELECT * relies on the table's column order matching the five titles.
-        mysql = "SELECT * FROM customer "
+        ' The columns are listed in the same order as the five titles.
+        mysql = "SELECT customer_id,customer_sname,customer_name,customer_add,customer_tel FROM customer "
         DA = New MySql.Data.MySqlClient.MySqlDataAdapter(mysql, cn)
         DS = New DataSet
         DA.Fill(DS, "table")
@@ -33,7 +33,7 @@ Public Class frm_select_custumer
         DS = New DataSet
         DA.Fill(DS, "table")
         datagrid_search.DataSource = DS.Tables("table")
-
+        chang_datagrid()
     End Sub
 
     Private Sub frm_select_custumer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
