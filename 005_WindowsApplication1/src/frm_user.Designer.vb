@@ -586,7 +586,7 @@ Partial Class frm_user
         'txt_add_status
         '
         Me.txt_add_status.FormattingEnabled = True
-        Me.txt_add_status.Items.AddRange(New Object() {"พนักงาน", "ผู้บริหาร" & Global.Microsoft.VisualBasic.ChrW(9), "admin"})
+        Me.txt_add_status.Items.AddRange(New Object() {"พนักงาน", "ผู้บริหาร", "admin"})
         Me.txt_add_status.Location = New System.Drawing.Point(121, 232)
         Me.txt_add_status.Name = "txt_add_status"
         Me.txt_add_status.Size = New System.Drawing.Size(94, 21)
