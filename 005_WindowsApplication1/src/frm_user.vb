@@ -15,6 +15,7 @@ Public Class frm_user
         code.DS = New DataSet
         code.DA.Fill(code.DS, "table")
         datagrid_search_user.DataSource = code.DS.Tables("table")
+        chang_datagrid()
  
 
     End Sub
@@ -58,6 +59,7 @@ Public Class frm_user
         code.DS = New DataSet
         code.DA.Fill(code.DS, "table")
         datagrid_search_user.DataSource = code.DS.Tables("table")
+        chang_datagrid()
     End Sub
 
     Public Sub generrate_user()
@@ -182,7 +184,7 @@ Public Class frm_user
     Private Sub txt_add_name_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_add_name.KeyPress
         '============================ ให้รับเฉพาะภาษาอังกฤษ และไทยเท่านั้น ==================
         Select Case Asc(e.KeyChar)
-            Case 1 To 240
+            Case 1 To 47
                 e.Handled = False
             Case 58 To 240
                 e.Handled = False
@@ -207,6 +209,7 @@ Public Class frm_user
 
     Private Sub btm_delete_Click(sender As Object, e As EventArgs) Handles btm_delete.Click
         '============================ ลบข้อมูล ==================
+        If datagrid_search_user.CurrentRow Is Nothing Then Exit Sub
         If code.confirm("คุณต้องการลบข้อมูลหรือไม่ ? ", "ยืนยัน") = vbNo Then Exit Sub
 
         Dim row_index As Integer = datagrid_search_user.CurrentRow.Index
@@ -269,8 +272,7 @@ Public Class frm_user
         Else
             If code.confirm("คุณต้องการแก้ไขข้อมูลหรือไม่ ? ", "ยืนยัน") = vbNo Then Exit Sub
 
-            Dim row_index As Integer = datagrid_search_user.CurrentRow.Index
-            Dim row_value As String = datagrid_search_user.Item(0, row_index).Value
+            Dim row_value As String = txt_show_user_id.Text
 
             code.connect_open()
             code.mysql = "update user set user_member = @user_member, user_fname = @user_fname, user_name = @user_name, user_add = @user_add, user_tel = @user_tel, user_username = @user_username, user_password = @user_password, user_status = @user_status where user_id = @user_id"
