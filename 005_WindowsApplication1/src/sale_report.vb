@@ -1,6 +1,7 @@
 Imports System.Drawing.Printing
 Imports MySql.Data.MySqlClient
 Public Class sale_report
+    Private printIndex As Integer = 0
     Sub re_product()
     End Sub
     Private Sub CalculateNet2()
@@ -40,6 +41,7 @@ Public Class sale_report
 
         Dim myfont17B As New Font("cordia new", 20, FontStyle.Bold)
         Dim myfont As New Font("cordia new", 18)
+        Dim myfont18B As New Font("cordia new", 18, FontStyle.Bold)
 
         Dim X As Integer() = {0, 35, 160, 250, 480, 550, 620, 700, 0}
         ' This is the heading row. Each data row adds 30 first, so the first data row lands at
@@ -49,9 +51,9 @@ Public Class sale_report
         e.Graphics.DrawString("......................................................................................................................................................", myfont, Brushes.Black, 20, 49)
         e.Graphics.DrawLine(Pens.Black, 20, 80, 780, 80)
 
-        e.Graphics.DrawString("ร้านตัวอย่าง", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 330, 90)
-        e.Graphics.DrawString("เลขที่ 1/1 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 280, 120)
-        e.Graphics.DrawString("จ.ตัวอย่าง  00000 เบอร์โทร 000-000000", New Font("cordia new", 18, FontStyle.Bold), Brushes.Black, 275, 150)
+        e.Graphics.DrawString("ร้านตัวอย่าง", myfont18B, Brushes.Black, 330, 90)
+        e.Graphics.DrawString("เลขที่ 1/1 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", myfont18B, Brushes.Black, 280, 120)
+        e.Graphics.DrawString("จ.ตัวอย่าง  00000 เบอร์โทร 000-000000", myfont18B, Brushes.Black, 275, 150)
 
         e.Graphics.DrawLine(Pens.Black, 30, 250, 785, 250)
         e.Graphics.DrawString("จากวันที่  " & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "  ถึงวันที่  " & Format(DateTimePicker2.Value, "dd/MM/yyyy"), myfont, Brushes.Black, 50, 180)
@@ -66,7 +68,7 @@ Public Class sale_report
         e.Graphics.DrawString("วันที่ขาย", myfont, Brushes.Black, X(7), Row)
 
         e.Graphics.DrawString("ราคาขายรวมทั้งหมด:  " & txt.Text & "  บาท", myfont17B, Brushes.Black, 400, 1050)
-        e.Graphics.DrawRectangle(New Pen(Color.Black), 30, 210, 760, 950)
+        e.Graphics.DrawRectangle(Pens.Black, 30, 210, 760, 950)
 
 
         '=================================
@@ -74,9 +76,15 @@ Public Class sale_report
         Dim MaxRow As Integer = datagrid_bbb.RowCount - 1
 
 
-        ' All grid rows are drawn from the top on each page, with no check for the page bottom.
-        For j As Integer = 0 To MaxRow
+        ' Grid rows continue from where the previous page stopped, down to the total line.
+        Dim startIndex As Integer = printIndex
+        printIndex = 0
+        For j As Integer = startIndex To MaxRow
 
+            If Row + 60 > 1050 Then
+                printIndex = j
+                Exit For
+            End If
             Row = Row + 30
             Dim DataS(8) As String
 
@@ -102,16 +110,22 @@ Public Class sale_report
         Next
 
 
-        ' Because n is Static, it keeps its value across previews and prints. The first run gives
-        ' five identical pages, and later runs on this form give one.
+        ' n counts the pages of the current run and is set back to 1 after the last page.
         Static n As Integer = 1
         Dim myfont48 As New Font("Arial", 48)
         Dim blackBrush As New SolidBrush(Color.Black)
 
-        If n < 5 Then
+        If printIndex > 0 Then
             n = n + 1
             e.HasMorePages = True
+        Else
+            n = 1
         End If
+        myfont17B.Dispose()
+        myfont.Dispose()
+        myfont18B.Dispose()
+        myfont48.Dispose()
+        blackBrush.Dispose()
     End Sub
 
 
@@ -124,11 +138,12 @@ Public Class sale_report
     Public Sub ggg()
         connect_open()
 
-        Dim year As String = Date.Now.Year
         code.mysql = "select * from sale where date_sale BETWEEN @date_from and @date_to"
         code.DA = New MySqlDataAdapter(code.mysql, code.cn)
-        code.DA.SelectCommand.Parameters.AddWithValue("@date_from", Format(DateTimePicker1.Value, " '" & year & "'-MM-dd"))
-        code.DA.SelectCommand.Parameters.AddWithValue("@date_to", Format(DateTimePicker2.Value, " '" & year & "'-MM-dd"))
+        ' Each picker's own Year goes in as a literal: it is Gregorian like the stored dates, also
+        ' where Windows formats dates in the Thai Buddhist calendar.
+        code.DA.SelectCommand.Parameters.AddWithValue("@date_from", Format(DateTimePicker1.Value, " '" & DateTimePicker1.Value.Year & "'-MM-dd"))
+        code.DA.SelectCommand.Parameters.AddWithValue("@date_to", Format(DateTimePicker2.Value, " '" & DateTimePicker2.Value.Year & "'-MM-dd"))
         code.DS = New DataSet
         code.DA.Fill(code.DS, "table")
         ' AutoGenerateColumns is False, so the grid columns bind by DataPropertyName. The columns
