@@ -44,6 +44,7 @@ Public Class frm_customer
         DS = New DataSet
         DA.Fill(DS, "table")
         datagrid_search.DataSource = DS.Tables("table")
+        chang_datagrid()
     End Sub
     Sub search_customer()
         connect_open()
@@ -56,6 +57,7 @@ Public Class frm_customer
         DS = New DataSet
         DA.Fill(DS, "table")
         datagrid_search.DataSource = DS.Tables("table")
+        chang_datagrid()
     End Sub
 
     ''' <summary>
@@ -103,6 +105,7 @@ Public Class frm_customer
     End Sub
 
     Private Sub btm_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btm_delete.Click
+        If datagrid_search.CurrentRow Is Nothing Then Exit Sub
         If confirm("คุณต้องการลบข้อมูลหรือไม่ ? ", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
         ' The row to delete is read from the grid's current row, after the confirmation.
         Dim select_index As Integer = datagrid_search.CurrentRow.Index
@@ -180,10 +183,8 @@ Public Class frm_customer
             msg_error("กรุณากรอกข้อมูลให้ครบ", "ผิดพลาด")
         Else
             If confirm("คุณต้องการแก้ไขข้อมูลหรือไม่ ? ", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
-            ' The row to update comes from the grid's current row, not txt_show_id. Clearing the
-            ' fields with Button1 leaves that selection in place.
-            Dim select_index As Integer = datagrid_search.CurrentRow.Index
-            Dim show_id As String = datagrid_search.Item(0, select_index).Value
+            ' The row to update is the one shown in txt_show_id, whatever the grid's current row.
+            Dim show_id As String = txt_show_id.Text
             connect_open()
             mysql = "update customer set customer_sname = @customer_sname, customer_name = @customer_name, customer_add = @customer_add, customer_tel = @customer_tel where customer_id = @customer_id"
             cmd = New MySql.Data.MySqlClient.MySqlCommand(mysql, cn)
