@@ -128,6 +128,7 @@ Public Class frm_manage_product
         DS = New DataSet
         DA.Fill(DS, "table")
         datagrid_price.DataSource = DS.Tables("table")
+        chang_datagrid()
     End Sub
 
     Private Sub frm_manage_product_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -192,10 +193,8 @@ Public Class frm_manage_product
             msg_error("กรุณากรอกข้อมูลให้ครบ", "ผิดพลาด")
             Exit Sub
         End If
-        ' The row to update comes from the grid's current row, not from txt_edit_id. If the
-        ' selection changes after a row was loaded, the edit goes to the newly selected product.
-        Dim index As Integer = datagrid_price.CurrentRow.Index
-        Dim id As String = datagrid_price.Item(0, index).Value
+        ' The row to update is the one loaded into txt_edit_id, whatever the grid's current row.
+        Dim id As String = txt_edit_id.Text
         If pic_edit.Image Is Nothing Then
             connect_open()
             ' product_balance is never updated here. Its edit box is read-only, and stock changes
@@ -242,8 +241,9 @@ Public Class frm_manage_product
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If datagrid_price.CurrentRow Is Nothing Then Exit Sub
         If confirm("คุณต้องการลบข้อมูลหรือไม่ ? ", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
-        ' Deletion also targets the grid's current row, not the loaded form fields.
+        ' Deletion targets the grid's current row, not the loaded form fields.
         Dim index As Integer = datagrid_price.CurrentRow.Index
         Dim id As String = datagrid_price.Item(0, index).Value
         connect_open()
