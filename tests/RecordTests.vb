@@ -57,8 +57,15 @@ Public Class RecordTests
                 Raise(customer.datagrid_search, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
                 Assert.Equal("1006", customer.txt_show_id.Text)
                 customer.txt_show_tel.Text = "0833333333"
+                ' The grid reloads with 1005 as its current row; the edit still goes to the shown 1006.
+                customer.txt_search.Text = ""
+                Assert.Equal("รหัสลูกค้า", customer.datagrid_search.Columns(0).HeaderText)
                 Click(customer.btm_edit)
                 Assert.Equal("0833333333", Scalar("select customer_tel from customer where customer_id = '1006'"))
+                Assert.Equal("0811111111", Scalar("select customer_tel from customer where customer_id = '1005'"))
+
+                customer.txt_search.Text = "nobody"
+                Click(customer.btm_delete)
 
                 customer.txt_search.Text = "Chiang Mai"
                 SelectRow(customer.datagrid_search, 0)
@@ -108,8 +115,12 @@ Public Class RecordTests
                 SelectRow(Forms.frm_user.datagrid_search_user, 0)
                 Raise(Forms.frm_user.datagrid_search_user, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
                 Forms.frm_user.txt_show_tel_user.Text = "0855555555"
+                ' The grid reloads with admin as its current row; the edit still goes to the shown 0002.
+                Forms.frm_user.txt_search_user.Text = ""
+                Assert.Equal("สถานะ", Forms.frm_user.datagrid_search_user.Columns(3).HeaderText)
                 Click(Forms.frm_user.btm_edit)
                 Assert.Equal("0855555555", Scalar("select user_tel from user where user_id = '0002'"))
+                Assert.Equal("admin", Scalar("select user_username from user where user_id = '0001'"))
 
                 Forms.frm_user.txt_search_user.Text = "Soms"
                 SelectRow(Forms.frm_user.datagrid_search_user, 0)

@@ -61,6 +61,57 @@ Public Class ReportTests
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells.Cast(Of DataGridViewCell).First(Function(c) c.OwningColumn.DataPropertyName = name OrElse c.OwningColumn.Name = name).FormattedValue)).ToArray()
     End Function
 
+    ''' <summary>Opens a date-search screen and searches from one date to another.</summary>
+    Private Shared Function Search(menu As String, screen As String, from As Date, until As Date) As Form
+        LogIn("admin", "admin1234")
+        CType(Member(Forms.frm_main, menu), ToolStripMenuItem).PerformClick()
+        Dim form = Application.OpenForms(screen)
+        Member(form, "DateTimePicker1").Value = from
+        Member(form, "DateTimePicker2").Value = until
+        CType(Member(form, "Button1"), Button).PerformClick()
+        Return form
+    End Function
+
+    <Theory>
+    <InlineData("ToolStripMenuItem1", "sale_report", "datagrid_bbb", "product_name")>
+    <InlineData("รายงานการสงผลตสนคาToolStripMenuItem", "frm_reportstock", "datagrid_stock", "add_stock_name")>
+    <InlineData("รายงานการรบสนคาเขาToolStripMenuItem", "frm_reportreceive", "datagrid_receive", "product_name")>
+    Public Sub ADateSearchFindsAnEarlierYearAlsoUnderTheThaiCalendar(menu As String, screen As String, grid As String, name As String)
+        Run(Sub()
+                Exec("insert into sale(sale_full_id, product_id, product_name, product_balance, product_total, user_id, customer_name, date_sale, vat) values('00003', '10001', 'belt', '1', 100, '0001', 'Somchai', '2024-03-05', 7)")
+                Exec("insert into add_stock(add_stock_id, add_stock_product_id, add_stock_name, add_stock_price, add_stock_balance, add_stock_order, add_stock_date) values('00004', '10001', 'belt', '100', '0', '2', '2024-03-05')")
+                Exec("insert into add_receive(stock_id, product_id, product_name, receive_order, date_receive) values('00004', '10001', 'belt', '2', '2024-03-05')")
+                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+                Try
+                    Dim form = Search(menu, screen, New Date(2024, 3, 1), New Date(2024, 3, 31))
+                    Assert.Equal({"belt"}, Column(Member(form, grid), name))
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData("ToolStripMenuItem1", "sale_report")>
+    <InlineData("รายงานการสงผลตสนคาToolStripMenuItem", "frm_reportstock")>
+    <InlineData("รายงานการรบสนคาเขาToolStripMenuItem", "frm_reportreceive")>
+    Public Sub FortyRowsPrintOnTwoPagesEachTime(menu As String, screen As String)
+        Run(Sub()
+                For i = 1 To 40
+                    Exec("insert into sale(sale_full_id, product_id, product_name, product_balance, product_total, user_id, customer_name, date_sale, vat) values(@0, '10001', 'belt', '1', 100, '0001', 'Somchai', curdate(), 7)", i)
+                    Exec("insert into add_stock(add_stock_id, add_stock_product_id, add_stock_name, add_stock_price, add_stock_balance, add_stock_order, add_stock_date) values(@0, '10001', 'belt', '100', '0', '2', curdate())", i)
+                    Exec("insert into add_receive(stock_id, product_id, product_name, receive_order, date_receive) values(@0, '10001', 'belt', '2', curdate())", i)
+                Next
+                Dim form = Search(menu, screen, Date.Today, Date.Today)
+                Dim pages As Integer = 0
+                AddHandler CType(Member(form, "PrintDocument1"), Drawing.Printing.PrintDocument).PrintPage, Sub() pages += 1
+                CType(Member(form, "Button2"), Button).PerformClick()
+                CType(Member(form, "Button2"), Button).PerformClick()
+                Assert.Equal(4, pages)
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheSalesReportFindsTheDaysSalesAndTheirTotal()
         Run(Sub()

@@ -42,6 +42,24 @@ Public Class ReturnTests
                 Assert.Equal({"00001", "00007", "10001", "belt", "5", "ชิ้น", "500", "Somchai", "0001", "damaged"},
                              {"cancel_full_id", "cancel_sale_full_id", "cancel_product_id", "cancel_product_name", "cancel_balance", "cancel_unit", "cancel_full_price", "cancel_customername", "cancel_user_name", "cancel_note"}.Select(Function(c) returned.Rows(0)(c).ToString()))
                 Assert.Equal(0L, Scalar("select count(*) from sale"))
+
+                ' One search finds two receipts: both are returned, and prices keep their satang.
+                For Each line In {({"00011", 12.75}), ({"00012", 250.0})}
+                    Exec("insert into sale(sale_full_id, product_id, product_name, product_balance, product_total, user_id, customer_name, date_sale, vat) values(@0, '10001', 'belt', '1', @1, '0001', 'Malee', curdate(), 0)", line)
+                Next
+                cancel.txt_search_cancel.Text = "0001"
+                Raise(cancel.txt_search_cancel, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                Assert.Equal("262.75", cancel.txt_total_cancel.Text)
+                cancel.txt_cancel_note.Text = "late"
+                cancel.btm_save.PerformClick()
+                Assert.Equal(0L, Scalar("select count(*) from sale"))
+
+                ' Saving again finds an empty grid.
+                Messages.Clear()
+                cancel.txt_cancel_note.Text = "late"
+                cancel.btm_save.PerformClick()
+                Assert.Equal({"ผิดพลาด: ไม่สามารถบันทึกได้"}, Messages)
+                Assert.Equal(4L, Scalar("select count(*) from cancel"))
             End Sub)
     End Sub
 End Class

@@ -55,4 +55,23 @@ Public Class StockTests
                 Assert.Equal(0L, Scalar("select count(*) from add_stock"))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AReceiptIsRefusedWholeWithAnEmptyQuantityOrWhenItsProductIsGone()
+        Run(Sub()
+                AddProduct("10001", "belt", 100, 10)
+                Exec("insert into add_stock(add_stock_id, add_stock_product_id, add_stock_name, add_stock_price, add_stock_balance, add_stock_order, add_stock_date) values('00001', '10001', 'belt', '100', '10', '4', curdate())")
+                LogIn("admin", "admin1234")
+                Forms.frm_main.ToolStripMenuItem2.PerformClick()
+                SelectRow(Forms.frm_stock.datagrid_view_order, 0)
+                Forms.frm_stock.btm_receive.PerformClick()
+                Forms.frm_add_order.Button1.PerformClick()
+                Exec("delete from product")
+                Forms.frm_add_order.txt_full_order.Text = "4"
+                Forms.frm_add_order.Button1.PerformClick()
+                Assert.Equal(2, Messages.Count)
+                Assert.Equal(0L, Scalar("select count(*) from add_receive"))
+                Assert.Equal(1L, Scalar("select count(*) from add_stock"))
+            End Sub)
+    End Sub
 End Class
