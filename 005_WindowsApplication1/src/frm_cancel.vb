@@ -2,9 +2,9 @@ Public Class frm_cancel
 
     Private Sub frm_cancel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'เรียกฟั่งชั้น
-        cancel()
+        new_cancel_id()
         txt_search_cancel.Select()
-        test()
+        show_total_words()
         chang_datagrid()
     End Sub
     'ค้นหาใบเสร็จที่ยกเลิกและสวตช์คืน
@@ -49,7 +49,7 @@ Public Class frm_cancel
             datagrid_cancel.Columns(n).HeaderText = m(n)
         Next
     End Sub
-    Private Sub CalculateNet2()
+    Private Sub CalculateNet()
         Dim i As Integer
         Dim net As Double = 0
         For i = 0 To datagrid_cancel.Rows.Count - 1
@@ -59,7 +59,7 @@ Public Class frm_cancel
         txt_total_cancel.Text = net.ToString("#,##0.00")
     End Sub
     'ตัวอักษรบาท
-    Sub test()
+    Sub show_total_words()
         Dim rd As New MoneyExt
         Try
             txt_test.Text = rd.NumberToThaiWord(CDbl(txt_total_cancel.Text))
@@ -74,14 +74,14 @@ Public Class frm_cancel
 
             ' Headers are set after the search because the new DataSource replaces the columns.
             chang_datagrid()
-            CalculateNet2()
-            test()
-            cancel()
+            CalculateNet()
+            show_total_words()
+            new_cancel_id()
         End If
     End Sub
 
 
-    Sub cancel()
+    Sub new_cancel_id()
         Try
             mysql = "select max(cancel_full_id) from cancel"
             Dim d As Integer
@@ -99,10 +99,10 @@ Public Class frm_cancel
             msg_error("กรุณากรอกเหตุผลการยกเลิกใบเสร็จ", "ผิดพลาด")
         Else
 
-            Dim num As String
-            Dim pid As String
-            Dim pname As String
-            Dim amount As String
+            Dim quantity As String
+            Dim receipt As String
+            Dim product_id As String
+            Dim product_name As String
             Dim unit As String
             Dim price As String
             Dim date_bill As String
@@ -115,10 +115,10 @@ Public Class frm_cancel
             ' name, 3 quantity, 4 unit, 5 price. The values array puts each one in the matching
             ' insert column.
             For i = 0 To datagrid_cancel.RowCount - 1
-                pid = datagrid_cancel.Rows(i).Cells(0).Value
-                pname = datagrid_cancel.Rows(i).Cells(1).Value
-                amount = datagrid_cancel.Rows(i).Cells(2).Value
-                num = datagrid_cancel.Rows(i).Cells(3).Value
+                receipt = datagrid_cancel.Rows(i).Cells(0).Value
+                product_id = datagrid_cancel.Rows(i).Cells(1).Value
+                product_name = datagrid_cancel.Rows(i).Cells(2).Value
+                quantity = datagrid_cancel.Rows(i).Cells(3).Value
                 unit = datagrid_cancel.Rows(i).Cells(4).Value
                 price = datagrid_cancel.Rows(i).Cells(5).Value
 
@@ -133,7 +133,7 @@ Public Class frm_cancel
                     mysql &= String.Format(" ,(@v{0}_0,@v{0}_1,@v{0}_2,@v{0}_3,@v{0}_4,@v{0}_5,@v{0}_6,@v{0}_7,@v{0}_8,@v{0}_9,@v{0}_10)", i)
 
                 End If
-                values = New String() {txt_cancel_id.Text, pid, pname, amount, num, unit, price, txt_cancel_customername.Text, txt_cancel_user.Text, txt_cancel_note.Text, date_bill}
+                values = New String() {txt_cancel_id.Text, receipt, product_id, product_name, quantity, unit, price, txt_cancel_customername.Text, txt_cancel_user.Text, txt_cancel_note.Text, date_bill}
                 For j = 0 To values.Length - 1
                     ' Empty cells are saved as "" instead of Nothing.
                     cmd.Parameters.AddWithValue("@v" & i & "_" & j, If(values(j), ""))
@@ -145,7 +145,7 @@ Public Class frm_cancel
                 msg_error("ไม่สามารถบันทึกได้", "ผิดพลาด")
             Else
                 msg_ok("บันทึกสำเร็จ", "สำเร็จ")
-                cancel()
+                new_cancel_id()
                 txt_cancel_customername.Text = ""
                 txt_cancel_user.Text = ""
                 txt_cancel_note.Text = ""
@@ -173,7 +173,7 @@ Public Class frm_cancel
     End Sub
 
     Private Sub txt_cancel_id_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_cancel_id.TextChanged
-        cancel()
+        new_cancel_id()
     End Sub
 
 End Class
