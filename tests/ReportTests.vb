@@ -73,7 +73,7 @@ Public Class ReportTests
     End Function
 
     <Theory>
-    <InlineData("ToolStripMenuItem1", "sale_report", "datagrid_bbb", "product_name")>
+    <InlineData("ToolStripMenuItem1", "sale_report", "datagrid_sale", "product_name")>
     <InlineData("รายงานการสงผลตสนคาToolStripMenuItem", "frm_reportstock", "datagrid_stock", "add_stock_name")>
     <InlineData("รายงานการรบสนคาเขาToolStripMenuItem", "frm_reportreceive", "datagrid_receive", "product_name")>
     Public Sub ADateSearchFindsAnEarlierYearAlsoUnderTheThaiCalendar(menu As String, screen As String, grid As String, name As String)
@@ -116,7 +116,7 @@ Public Class ReportTests
     Public Sub TheSalesReportFindsTheDaysSalesAndTheirTotal()
         Run(Sub()
                 Dim total As String = Nothing
-                Dim grid = SearchPreviewAndOpen(Forms.frm_main.ToolStripMenuItem1, "sale_report", "datagrid_bbb", "report_view_sale", total)
+                Dim grid = SearchPreviewAndOpen(Forms.frm_main.ToolStripMenuItem1, "sale_report", "datagrid_sale", "report_view_sale", total)
                 Assert.Equal({"belt", "wallet"}, Column(grid, "product_name"))
                 Assert.Equal("750.00", total)
                 Assert.Equal(3, ReportRows("report_view_sale").Count)

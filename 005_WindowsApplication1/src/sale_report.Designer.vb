@@ -36,7 +36,7 @@ Partial Class sale_report
         Me.Button3 = New System.Windows.Forms.Button
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.Label1 = New System.Windows.Forms.Label
-        Me.datagrid_bbb = New System.Windows.Forms.DataGridView
+        Me.datagrid_sale = New System.Windows.Forms.DataGridView
         Me.SaleidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.SalefullidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ProductidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -57,7 +57,7 @@ Partial Class sale_report
         Me.Panel1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.Panel2.SuspendLayout()
-        CType(Me.datagrid_bbb, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.datagrid_sale, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.saleBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ds_report, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel3.SuspendLayout()
@@ -177,20 +177,20 @@ Partial Class sale_report
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "รายงานการขายสินค้า"
         '
-        'datagrid_bbb
+        'datagrid_sale
         '
-        Me.datagrid_bbb.AllowUserToDeleteRows = False
-        Me.datagrid_bbb.AutoGenerateColumns = False
-        Me.datagrid_bbb.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.datagrid_bbb.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SaleidDataGridViewTextBoxColumn, Me.SalefullidDataGridViewTextBoxColumn, Me.ProductidDataGridViewTextBoxColumn, Me.ProductnameDataGridViewTextBoxColumn, Me.ProductbalanceDataGridViewTextBoxColumn, Me.ProducttotalDataGridViewTextBoxColumn, Me.UseridDataGridViewTextBoxColumn, Me.CustomernameDataGridViewTextBoxColumn, Me.DatesaleDataGridViewTextBoxColumn, Me.VatDataGridViewTextBoxColumn})
-        Me.datagrid_bbb.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
-        Me.datagrid_bbb.DataSource = Me.saleBindingSource
-        Me.datagrid_bbb.Location = New System.Drawing.Point(35, 117)
-        Me.datagrid_bbb.Name = "datagrid_bbb"
-        Me.datagrid_bbb.ReadOnly = True
-        Me.datagrid_bbb.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.datagrid_bbb.Size = New System.Drawing.Size(847, 272)
-        Me.datagrid_bbb.TabIndex = 2
+        Me.datagrid_sale.AllowUserToDeleteRows = False
+        Me.datagrid_sale.AutoGenerateColumns = False
+        Me.datagrid_sale.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.datagrid_sale.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SaleidDataGridViewTextBoxColumn, Me.SalefullidDataGridViewTextBoxColumn, Me.ProductidDataGridViewTextBoxColumn, Me.ProductnameDataGridViewTextBoxColumn, Me.ProductbalanceDataGridViewTextBoxColumn, Me.ProducttotalDataGridViewTextBoxColumn, Me.UseridDataGridViewTextBoxColumn, Me.CustomernameDataGridViewTextBoxColumn, Me.DatesaleDataGridViewTextBoxColumn, Me.VatDataGridViewTextBoxColumn})
+        Me.datagrid_sale.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
+        Me.datagrid_sale.DataSource = Me.saleBindingSource
+        Me.datagrid_sale.Location = New System.Drawing.Point(35, 117)
+        Me.datagrid_sale.Name = "datagrid_sale"
+        Me.datagrid_sale.ReadOnly = True
+        Me.datagrid_sale.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.datagrid_sale.Size = New System.Drawing.Size(847, 272)
+        Me.datagrid_sale.TabIndex = 2
         '
         'SaleidDataGridViewTextBoxColumn
         '
@@ -340,7 +340,7 @@ Partial Class sale_report
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(913, 446)
-        Me.Controls.Add(Me.datagrid_bbb)
+        Me.Controls.Add(Me.datagrid_sale)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "sale_report"
@@ -350,7 +350,7 @@ Partial Class sale_report
         Me.GroupBox1.PerformLayout()
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
-        CType(Me.datagrid_bbb, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.datagrid_sale, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.saleBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ds_report, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel3.ResumeLayout(False)
@@ -364,7 +364,7 @@ Partial Class sale_report
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents datagrid_bbb As System.Windows.Forms.DataGridView
+    Friend WithEvents datagrid_sale As System.Windows.Forms.DataGridView
     Friend WithEvents saleBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ds_report As WindowsApplication1.ds_report
     Friend WithEvents saleTableAdapter As WindowsApplication1.ds_reportTableAdapters.saleTableAdapter

@@ -4,22 +4,22 @@ Public Class sale_report
     Private printIndex As Integer = 0
     Sub re_product()
     End Sub
-    Private Sub CalculateNet2()
+    Private Sub CalculateNet()
 
         Dim i As Integer = 0
-        Dim sum4 As Double
+        Dim sum As Double
 
 
-        sum4 = 0
-        For i = 0 To datagrid_bbb.Rows.Count - 1
+        sum = 0
+        For i = 0 To datagrid_sale.Rows.Count - 1
 
             ' Cell 5 is product_total in the designer column order. An empty cell (Nothing) adds
             ' 0, but a DBNull value makes CDbl throw.
-            sum4 += CDbl(datagrid_bbb.Rows(i).Cells(5).Value)
+            sum += CDbl(datagrid_sale.Rows(i).Cells(5).Value)
 
         Next
         ' For example, a sum of 1234.5 is shown as "1,234.50".
-        txt.Text = sum4.ToString("#,##0.00")
+        txt.Text = sum.ToString("#,##0.00")
 
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -33,13 +33,13 @@ Public Class sale_report
         code.DS = New DataSet
         code.DA.Fill(code.DS, "table")
         Dim i As Integer
-        For i = 0 To datagrid_bbb.RowCount - 1
+        For i = 0 To datagrid_sale.RowCount - 1
         Next
         Dim datatable As DataTable
         datatable = code.cmd_excuteDataTable()
 
 
-        Dim myfont17B As New Font("cordia new", 20, FontStyle.Bold)
+        Dim myfont20B As New Font("cordia new", 20, FontStyle.Bold)
         Dim myfont As New Font("cordia new", 18)
         Dim myfont18B As New Font("cordia new", 18, FontStyle.Bold)
 
@@ -47,7 +47,7 @@ Public Class sale_report
         ' This is the heading row. Each data row adds 30 first, so the first data row lands at
         ' 250, on the rule drawn there.
         Dim Row As Integer = 220
-        e.Graphics.DrawString("รายงานการขาย", myfont17B, Brushes.Red, 350, 40)
+        e.Graphics.DrawString("รายงานการขาย", myfont20B, Brushes.Red, 350, 40)
         e.Graphics.DrawString("......................................................................................................................................................", myfont, Brushes.Black, 20, 49)
         e.Graphics.DrawLine(Pens.Black, 20, 80, 780, 80)
 
@@ -67,13 +67,13 @@ Public Class sale_report
         e.Graphics.DrawString("vat", myfont, Brushes.Black, X(6), Row)
         e.Graphics.DrawString("วันที่ขาย", myfont, Brushes.Black, X(7), Row)
 
-        e.Graphics.DrawString("ราคาขายรวมทั้งหมด:  " & txt.Text & "  บาท", myfont17B, Brushes.Black, 400, 1050)
+        e.Graphics.DrawString("ราคาขายรวมทั้งหมด:  " & txt.Text & "  บาท", myfont20B, Brushes.Black, 400, 1050)
         e.Graphics.DrawRectangle(Pens.Black, 30, 210, 760, 950)
 
 
         '=================================
 
-        Dim MaxRow As Integer = datagrid_bbb.RowCount - 1
+        Dim MaxRow As Integer = datagrid_sale.RowCount - 1
 
 
         ' Grid rows continue from where the previous page stopped, down to the total line.
@@ -88,15 +88,15 @@ Public Class sale_report
             Row = Row + 30
             Dim DataS(8) As String
 
-            DataS(1) = datagrid_bbb.Rows(j).Cells(1).Value
-            DataS(2) = datagrid_bbb.Rows(j).Cells(2).Value
-            DataS(3) = datagrid_bbb.Rows(j).Cells(3).Value
-            DataS(4) = datagrid_bbb.Rows(j).Cells(4).Value
-            DataS(5) = datagrid_bbb.Rows(j).Cells(5).Value
+            DataS(1) = datagrid_sale.Rows(j).Cells(1).Value
+            DataS(2) = datagrid_sale.Rows(j).Cells(2).Value
+            DataS(3) = datagrid_sale.Rows(j).Cells(3).Value
+            DataS(4) = datagrid_sale.Rows(j).Cells(4).Value
+            DataS(5) = datagrid_sale.Rows(j).Cells(5).Value
             ' Vat (cell 9) comes before date_sale (cell 8) so the values match the heading order
             ' at X(6) and X(7).
-            DataS(6) = datagrid_bbb.Rows(j).Cells(9).Value
-            DataS(7) = datagrid_bbb.Rows(j).Cells(8).Value
+            DataS(6) = datagrid_sale.Rows(j).Cells(9).Value
+            DataS(7) = datagrid_sale.Rows(j).Cells(8).Value
 
 
             e.Graphics.DrawString(DataS(1), myfont, Brushes.Black, X(1), Row)
@@ -110,22 +110,13 @@ Public Class sale_report
         Next
 
 
-        ' n counts the pages of the current run and is set back to 1 after the last page.
-        Static n As Integer = 1
-        Dim myfont48 As New Font("Arial", 48)
-        Dim blackBrush As New SolidBrush(Color.Black)
-
+        ' Another page follows while grid rows remain.
         If printIndex > 0 Then
-            n = n + 1
             e.HasMorePages = True
-        Else
-            n = 1
         End If
-        myfont17B.Dispose()
+        myfont20B.Dispose()
         myfont.Dispose()
         myfont18B.Dispose()
-        myfont48.Dispose()
-        blackBrush.Dispose()
     End Sub
 
 
@@ -135,7 +126,7 @@ Public Class sale_report
     Private Sub sale_report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
-    Public Sub ggg()
+    Public Sub search_sale()
         connect_open()
 
         code.mysql = "select * from sale where date_sale BETWEEN @date_from and @date_to"
@@ -148,12 +139,12 @@ Public Class sale_report
         code.DA.Fill(code.DS, "table")
         ' AutoGenerateColumns is False, so the grid columns bind by DataPropertyName. The columns
         ' from "select *" must keep those names.
-        datagrid_bbb.DataSource = code.DS.Tables("table")
+        datagrid_sale.DataSource = code.DS.Tables("table")
         ' On Error Resume Next
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ggg()
-        CalculateNet2()
+        search_sale()
+        CalculateNet()
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
@@ -176,6 +167,6 @@ Public Class sale_report
     Private Sub txt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt.TextChanged
         ' Setting txt.Text here raises TextChanged once more, but the same text raises no further
         ' event, so this does not loop. Typed text is replaced by the computed total.
-        CalculateNet2()
+        CalculateNet()
     End Sub
 End Class
