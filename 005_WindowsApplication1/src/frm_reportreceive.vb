@@ -45,10 +45,6 @@ Public Class frm_reportreceive
         For i As Integer = 0 To datagrid_receive.RowCount - 1
 
         Next
-        'เก็บข้อมูลลง DataTable
-        Dim TableStudent As DataTable
-        TableStudent = DS.Tables("table")
-
         ' These are x positions in hundredths of an inch. Index 0 and 6 are never set, and the
         ' date column uses intX(7) = 700.
         Dim intX As Integer() = New Integer(8) {}
@@ -60,27 +56,26 @@ Public Class frm_reportreceive
         intX(6) = 620
         intX(7) = 700
 
-        Dim HEAD As Font = New Font("cordia new", 20, FontStyle.Bold)
-        Dim CourierNew10 As Font = New Font("cordia new", 18)
+        Dim CordiaNew18 As Font = New Font("cordia new", 18)
         Dim intZ As Integer = 220
         Dim TitleFont As Font = New Font("cordia new", 24, FontStyle.Bold)
         Dim ShopFont As Font = New Font("cordia new", 18, FontStyle.Bold)
         e.Graphics.DrawString("รายงานการรับสินค้าเข้า", TitleFont, Brushes.Red, 300, 40)
-        e.Graphics.DrawString("......................................................................................................................................................", CourierNew10, Brushes.Black, 20, 49)
+        e.Graphics.DrawString("......................................................................................................................................................", CordiaNew18, Brushes.Black, 20, 49)
         e.Graphics.DrawLine(Pens.Black, 20, 80, 780, 80)
         e.Graphics.DrawString("ร้านตัวอย่าง จำกัด", ShopFont, Brushes.Black, 330, 90)
         e.Graphics.DrawString("เลขที่ 1/1 ม. 1 ต.ตัวอย่าง อ.ตัวอย่าง", ShopFont, Brushes.Black, 280, 120)
         e.Graphics.DrawString("จ.ตัวอย่าง  10000 เบอร์โทร 000-000000", ShopFont, Brushes.Black, 275, 150)
         e.Graphics.DrawLine(Pens.Black, 30, 250, 785, 250)
-        e.Graphics.DrawString("จากวันที่  " & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "  " & "ถึงวันที่  " & Format(DateTimePicker2.Value, "dd/MM/yyyy"), CourierNew10, Brushes.Black, 50, 180)
-        e.Graphics.DrawString("วันที่" + CStr(System.DateTime.Today), CourierNew10, Brushes.Black, 650, 30)
+        e.Graphics.DrawString("จากวันที่  " & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "  " & "ถึงวันที่  " & Format(DateTimePicker2.Value, "dd/MM/yyyy"), CordiaNew18, Brushes.Black, 50, 180)
+        e.Graphics.DrawString("วันที่" + CStr(System.DateTime.Today), CordiaNew18, Brushes.Black, 650, 30)
 
-        e.Graphics.DrawString("ลำดับที่", CourierNew10, Brushes.Black, intX(1), intZ)
-        e.Graphics.DrawString("เลขที่ใบสั่งผลิต", CourierNew10, Brushes.Black, intX(2), intZ)
-        e.Graphics.DrawString("รหัสสินค้า", CourierNew10, Brushes.Black, intX(3), intZ)
-        e.Graphics.DrawString("รายการ", CourierNew10, Brushes.Black, intX(4), intZ)
-        e.Graphics.DrawString("จำนวนที่รับเข้า", CourierNew10, Brushes.Black, intX(5), intZ)
-        e.Graphics.DrawString("วันที่รับเข้า", CourierNew10, Brushes.Black, intX(7), intZ)
+        e.Graphics.DrawString("ลำดับที่", CordiaNew18, Brushes.Black, intX(1), intZ)
+        e.Graphics.DrawString("เลขที่ใบสั่งผลิต", CordiaNew18, Brushes.Black, intX(2), intZ)
+        e.Graphics.DrawString("รหัสสินค้า", CordiaNew18, Brushes.Black, intX(3), intZ)
+        e.Graphics.DrawString("รายการ", CordiaNew18, Brushes.Black, intX(4), intZ)
+        e.Graphics.DrawString("จำนวนที่รับเข้า", CordiaNew18, Brushes.Black, intX(5), intZ)
+        e.Graphics.DrawString("วันที่รับเข้า", CordiaNew18, Brushes.Black, intX(7), intZ)
 
         Using BoxPen As Pen = New Pen(System.Drawing.Color.Black)
             e.Graphics.DrawRectangle(BoxPen, 30, 210, 760, 950)
@@ -89,7 +84,7 @@ Public Class frm_reportreceive
         ' Rows come from the grid as shown, not from the query above. Each row sits 30 units below
         ' the last, so the first is at 250, just under the heading line.
         For R As Integer = printRow To datagrid_receive.RowCount - 1
-            If intZ + 30 + CourierNew10.GetHeight(e.Graphics) > 210 + 950 Then Exit For
+            If intZ + 30 + CordiaNew18.GetHeight(e.Graphics) > 210 + 950 Then Exit For
             intZ = intZ + 30
             'แปลงเป็นค่า String แล้วเก็บลงตัวแปร
             Dim strRow As String() = New String(7) {}
@@ -103,40 +98,27 @@ Public Class frm_reportreceive
             strRow(6) = datagrid_receive.Rows(R).Cells(5).Value
 
             'พิมพ์รายการสินค้า
-            e.Graphics.DrawString(strRow(1), CourierNew10, Brushes.Black, intX(1), intZ)
-            e.Graphics.DrawString(strRow(2), CourierNew10, Brushes.Black, intX(2), intZ)
-            e.Graphics.DrawString(strRow(3), CourierNew10, Brushes.Black, intX(3), intZ)
-            e.Graphics.DrawString(strRow(4), CourierNew10, Brushes.Black, intX(4), intZ)
-            e.Graphics.DrawString(strRow(5), CourierNew10, Brushes.Black, intX(5), intZ)
-            e.Graphics.DrawString(strRow(6), CourierNew10, Brushes.Black, intX(7), intZ)
+            e.Graphics.DrawString(strRow(1), CordiaNew18, Brushes.Black, intX(1), intZ)
+            e.Graphics.DrawString(strRow(2), CordiaNew18, Brushes.Black, intX(2), intZ)
+            e.Graphics.DrawString(strRow(3), CordiaNew18, Brushes.Black, intX(3), intZ)
+            e.Graphics.DrawString(strRow(4), CordiaNew18, Brushes.Black, intX(4), intZ)
+            e.Graphics.DrawString(strRow(5), CordiaNew18, Brushes.Black, intX(5), intZ)
+            e.Graphics.DrawString(strRow(6), CordiaNew18, Brushes.Black, intX(7), intZ)
             printRow = R + 1
 
         Next
 
-        ' Being Static, pageNum keeps its count across pages and is set back to 1 when a print run ends.
-        Static pageNum As Integer = 1
-        Dim totalPage As Integer = 5
-
-        Dim HEAD1 As Font = New Font("Arial", 48)
-        Dim PageTotal As SolidBrush = New SolidBrush(Color.Black)
-
-
         ' HasMorePages asks for another page while grid rows remain to be printed. Each page
         ' carries on from the row after the last one printed.
         If printRow < datagrid_receive.RowCount Then
-            pageNum += 1
             e.HasMorePages = True
         Else
-            pageNum = 1
             printRow = 0
         End If
 
-        HEAD.Dispose()
-        CourierNew10.Dispose()
+        CordiaNew18.Dispose()
         TitleFont.Dispose()
         ShopFont.Dispose()
-        HEAD1.Dispose()
-        PageTotal.Dispose()
     End Sub
 
     Private Sub datagrid_receive_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datagrid_receive.CellContentClick
