@@ -25,7 +25,7 @@ Public Class frm_reportstock
     ''' Cells 3 and 4 are price per unit and quantity, in the designer's column order. For example,
     ''' rows of 150×4 and 80×10 give "1,400.00".
     ''' </summary>
-    Private Sub CalculateNet2()
+    Private Sub CalculateNet()
         Dim i As Integer
         Dim sum As Double = 0
         For i = 0 To datagrid_stock.Rows.Count - 1
@@ -41,7 +41,7 @@ Public Class frm_reportstock
 
 
         ' This must run after stock() because the sum is read from the rows now in the grid.
-        CalculateNet2()
+        CalculateNet()
 
     End Sub
 
@@ -106,9 +106,9 @@ Public Class frm_reportstock
         e.Graphics.DrawRectangle(Pens.Black, 50, 210, 750, 950)
         e.Graphics.DrawLine(Pens.Black, 50, 1095, 790, 1095)
 
-        Dim x0 As Integer = datagrid_stock.RowCount - 1
+        Dim lastRow As Integer = datagrid_stock.RowCount - 1
         Dim a As Integer
-        For a = printRow To x0
+        For a = printRow To lastRow
             If lineheight + 30 > 1065 Then Exit For
             lineheight += 30
             Dim S(7) As String
@@ -130,21 +130,14 @@ Public Class frm_reportstock
         Next
         printRow = a
         ' เพิ่มหน้า
-        Static _h As Integer = 1
-        Dim f As Font = New Font("Arial", 48)
-        Dim b As SolidBrush = New SolidBrush(Color.Black)
-        ' _h is Static, so it keeps its value across pages and later print runs. Another page
-        ' follows while grid rows remain.
-        If printRow <= x0 Then
-            _h += 1
+        ' Another page follows while grid rows remain.
+        If printRow <= lastRow Then
             e.HasMorePages = True
         End If
         font.Dispose()
         font1.Dispose()
         fontTitle.Dispose()
         fontBold.Dispose()
-        f.Dispose()
-        b.Dispose()
     End Sub
 
     Private printRow As Integer = 0
