@@ -6,7 +6,7 @@ Public Class RecordTests
     Public Sub AProductIsAddedWithItsPictureFoundEditedAndDeleted()
         Run(Sub()
                 LogIn("admin", "admin1234")
-                Forms.frm_main.TestToolStripMenuItem.PerformClick()
+                Forms.frm_main.ProductToolStripMenuItem.PerformClick()
                 Dim product = Forms.frm_manage_product
                 Assert.Equal("10003", product.txt_add_id.Text)
                 product.txt_add_name.Text = "belt"

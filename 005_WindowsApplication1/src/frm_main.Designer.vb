@@ -36,7 +36,7 @@ Partial Class frm_main
         Me.lbl_user_id = New System.Windows.Forms.ToolStripStatusLabel
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
         Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton
-        Me.TestToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ProductToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.cancel_product = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
@@ -156,7 +156,7 @@ Partial Class frm_main
         '
         'ToolStripDropDownButton1
         '
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestToolStripMenuItem, Me.ToolStripMenuItem2, Me.cancel_product})
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProductToolStripMenuItem, Me.ToolStripMenuItem2, Me.cancel_product})
         Me.ToolStripDropDownButton1.Image = Global.WindowsApplication1.My.Resources.Resources.leather
         Me.ToolStripDropDownButton1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
@@ -166,11 +166,11 @@ Partial Class frm_main
         Me.ToolStripDropDownButton1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.ToolStripDropDownButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        'TestToolStripMenuItem
+        'ProductToolStripMenuItem
         '
-        Me.TestToolStripMenuItem.Name = "TestToolStripMenuItem"
-        Me.TestToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
-        Me.TestToolStripMenuItem.Text = "เพิ่ม/ลบ/แก้ไข สินค้า"
+        Me.ProductToolStripMenuItem.Name = "ProductToolStripMenuItem"
+        Me.ProductToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.ProductToolStripMenuItem.Text = "เพิ่ม/ลบ/แก้ไข สินค้า"
         '
         'ToolStripMenuItem2
         '
@@ -310,7 +310,7 @@ Partial Class frm_main
     Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents lbl_timelogin As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

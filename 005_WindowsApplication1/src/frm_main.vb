@@ -32,7 +32,7 @@ Public Class frm_main
         sale_report.Show()
     End Sub
 
-    Private Sub TestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestToolStripMenuItem.Click
+    Private Sub ProductToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductToolStripMenuItem.Click
         frm_manage_product.MdiParent = Me
         frm_manage_product.Show()
     End Sub
