@@ -112,13 +112,15 @@ Public Class frm_reportreceive
         ' carries on from the row after the last one printed.
         If printRow < datagrid_receive.RowCount Then
             e.HasMorePages = True
-        Else
-            printRow = 0
         End If
 
         CordiaNew18.Dispose()
         TitleFont.Dispose()
         ShopFont.Dispose()
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        printRow = 0
     End Sub
 
     Private Sub datagrid_receive_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datagrid_receive.CellContentClick

@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 Imports MySql.Data.MySqlClient
 Public Class sale_report
-    Private printIndex As Integer = 0
+    Private printRow As Integer = 0
     Sub re_product()
     End Sub
     Private Sub CalculateNet()
@@ -77,14 +77,9 @@ Public Class sale_report
 
 
         ' Grid rows continue from where the previous page stopped, down to the total line.
-        Dim startIndex As Integer = printIndex
-        printIndex = 0
-        For j As Integer = startIndex To MaxRow
+        For j As Integer = printRow To MaxRow
 
-            If Row + 60 > 1050 Then
-                printIndex = j
-                Exit For
-            End If
+            If Row + 60 > 1050 Then Exit For
             Row = Row + 30
             Dim DataS(8) As String
 
@@ -106,12 +101,13 @@ Public Class sale_report
             e.Graphics.DrawString(DataS(5) & "-", myfont, Brushes.Black, X(5), Row)
             e.Graphics.DrawString(DataS(6), myfont, Brushes.Black, X(6), Row)
             e.Graphics.DrawString(DataS(7), myfont, Brushes.Black, X(7), Row)
+            printRow = j + 1
 
         Next
 
 
         ' Another page follows while grid rows remain.
-        If printIndex > 0 Then
+        If printRow <= MaxRow Then
             e.HasMorePages = True
         End If
         myfont20B.Dispose()
@@ -122,6 +118,10 @@ Public Class sale_report
 
     ' =================================================================
 
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint
+        printRow = 0
+    End Sub
 
     Private Sub sale_report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
