@@ -32,9 +32,6 @@ Public Class frm_customer
 
     Private Sub frm_customer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         load_customer()
-        ' This must run after load_customer, because the grid has columns only once its DataSource
-        ' is set.
-        chang_datagrid()
         txt_add_id.Text = "max"
     End Sub
     Sub load_customer()

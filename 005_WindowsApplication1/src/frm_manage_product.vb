@@ -133,7 +133,6 @@ Public Class frm_manage_product
 
     Private Sub frm_manage_product_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         re_product()
-        chang_datagrid()
         ' Setting any text here raises TextChanged, which replaces it with the next free product
         ' id. Setting the same id a second time raises no further event, so the handler stops.
         txt_add_id.Text = "max"

@@ -23,7 +23,6 @@ Public Class frm_user
     Private Sub frm_user_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '============================ ฟอร์มโหลด ===================
         load_user()
-        chang_datagrid()
         generrate_user()
     End Sub
 
