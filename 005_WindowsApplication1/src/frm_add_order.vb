@@ -35,8 +35,7 @@ Public Class frm_add_order
             .Parameters.AddWithValue("date_receive", date1)
         End With
         ' The insert and the balance update are committed together; the delete runs only after both succeed.
-        If cmd.ExecuteNonQuery >= 1 Then
-        Else
+        If cmd.ExecuteNonQuery < 1 Then
             Call msg_error("เพิ่มข้อมูลไม่สำเร็จ", "ผิดพลาด")
             tr.Rollback()
             Exit Sub

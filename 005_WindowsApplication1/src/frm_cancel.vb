@@ -163,9 +163,7 @@ Public Class frm_cancel
                     sale_full_id = datagrid_cancel.Rows(i).Cells(0).Value
                     cmd = New MySql.Data.MySqlClient.MySqlCommand(mysql, cn)
                     cmd.Parameters.AddWithValue("@sale_full_id", sale_full_id)
-                    If cmd.ExecuteNonQuery >= 1 Then
-                    Else
-                    End If
+                    cmd.ExecuteNonQuery()
                 End If
             Next
             datagrid_cancel.DataSource = Nothing
