@@ -40,14 +40,9 @@ Public Class ReportTests
     ''' <summary>Searches today on a date-search screen, previews its print and opens its report window.</summary>
     Private Shared Function SearchPreviewAndOpen(menu As ToolStripMenuItem, screen As String, grid As String, report As String, ByRef total As String) As DataGridView
         SeedEveryTable()
-        LogIn("admin", "admin1234")
-        menu.PerformClick()
-        Dim form = Application.OpenForms(screen)
-        Member(form, "DateTimePicker1").Value = Date.Today
-        Member(form, "DateTimePicker2").Value = Date.Today
+        Dim form = Search(menu, screen, Date.Today, Date.Today)
         Dim pages As Integer = 0
         AddHandler CType(Member(form, "PrintDocument1"), Drawing.Printing.PrintDocument).PrintPage, Sub() pages += 1
-        CType(Member(form, "Button1"), Button).PerformClick()
         CType(Member(form, "Button2"), Button).PerformClick()
         Assert.Equal({"PrintPreviewDialog"}, Messages.Select(Function(m) m.Split(" "c).Last()))
         Assert.True(pages > 0)
@@ -62,9 +57,9 @@ Public Class ReportTests
     End Function
 
     ''' <summary>Opens a date-search screen and searches from one date to another.</summary>
-    Private Shared Function Search(menu As String, screen As String, from As Date, until As Date) As Form
+    Private Shared Function Search(menu As ToolStripMenuItem, screen As String, from As Date, until As Date) As Form
         LogIn("admin", "admin1234")
-        CType(Member(Forms.frm_main, menu), ToolStripMenuItem).PerformClick()
+        menu.PerformClick()
         Dim form = Application.OpenForms(screen)
         Member(form, "DateTimePicker1").Value = from
         Member(form, "DateTimePicker2").Value = until
@@ -84,7 +79,7 @@ Public Class ReportTests
                 Dim culture = Threading.Thread.CurrentThread.CurrentCulture
                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
                 Try
-                    Dim form = Search(menu, screen, New Date(2024, 3, 1), New Date(2024, 3, 31))
+                    Dim form = Search(Member(Forms.frm_main, menu), screen, New Date(2024, 3, 1), New Date(2024, 3, 31))
                     Assert.Equal({"belt"}, Column(Member(form, grid), name))
                 Finally
                     Threading.Thread.CurrentThread.CurrentCulture = culture
@@ -103,7 +98,7 @@ Public Class ReportTests
                     Exec("insert into add_stock(add_stock_id, add_stock_product_id, add_stock_name, add_stock_price, add_stock_balance, add_stock_order, add_stock_date) values(@0, '10001', 'belt', '100', '0', '2', curdate())", i)
                     Exec("insert into add_receive(stock_id, product_id, product_name, receive_order, date_receive) values(@0, '10001', 'belt', '2', curdate())", i)
                 Next
-                Dim form = Search(menu, screen, Date.Today, Date.Today)
+                Dim form = Search(Member(Forms.frm_main, menu), screen, Date.Today, Date.Today)
                 Dim pages As Integer = 0
                 AddHandler CType(Member(form, "PrintDocument1"), Drawing.Printing.PrintDocument).PrintPage, Sub() pages += 1
                 CType(Member(form, "Button2"), Button).PerformClick()
