@@ -108,12 +108,15 @@ Public Class RecordTests
                 Messages.Clear()
                 FillEmployee("3101001234565", "somsak", "password1")
                 Assert.Equal("พนักงาน", Scalar("select user_status from user where user_id = '0002' and user_username = 'somsak'"))
+                Dim stored As String = Scalar("select user_password from user where user_id = '0002'")
+                Assert.DoesNotContain("password1", stored)
                 Assert.Equal("0003", Forms.frm_user.txt_add_id.Text)
 
                 Forms.frm_user.txt_search_user.Text = "Somsak"
                 Assert.Equal(1, Forms.frm_user.datagrid_search_user.Rows.Count)
                 SelectRow(Forms.frm_user.datagrid_search_user, 0)
                 Raise(Forms.frm_user.datagrid_search_user, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Assert.Equal("", Forms.frm_user.txt_show_password.Text)
                 Forms.frm_user.txt_show_tel_user.Text = "0855555555"
                 ' The grid reloads with admin as its current row; the edit still goes to the shown 0002.
                 Forms.frm_user.txt_search_user.Text = ""
@@ -121,6 +124,14 @@ Public Class RecordTests
                 Click(Forms.frm_user.btm_edit)
                 Assert.Equal("0855555555", Scalar("select user_tel from user where user_id = '0002'"))
                 Assert.Equal("admin", Scalar("select user_username from user where user_id = '0001'"))
+                ' A blank password box keeps the password; a new one is stored hashed.
+                Assert.Equal(stored, Scalar("select user_password from user where user_id = '0002'"))
+                Forms.frm_user.txt_search_user.Text = "Somsak"
+                SelectRow(Forms.frm_user.datagrid_search_user, 0)
+                Raise(Forms.frm_user.datagrid_search_user, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Forms.frm_user.txt_show_password.Text = "password2"
+                Click(Forms.frm_user.btm_edit)
+                Assert.True(check_password("password2", Scalar("select user_password from user where user_id = '0002'")))
 
                 Forms.frm_user.txt_search_user.Text = "Soms"
                 SelectRow(Forms.frm_user.datagrid_search_user, 0)

@@ -26,7 +26,7 @@ Public Class ReportTests
     <InlineData("report_cancel", "reportcancel", "returned belt")>
     <InlineData("ToolStripMenuItem5", "reportmaterial", "cow leather")>
     <InlineData("ToolStripMenuItem4", "frm_reportproduct", "belt")>
-    <InlineData("report_user", "frm_report_user", "admin1234")>
+    <InlineData("report_user", "frm_report_user", "1101700230708")>
     <InlineData("report_customer", "review_customer", "Somchai")>
     Public Sub EachMenuReportWindowShowsTheRowsOfItsTable(menu As String, window As String, shown As String)
         Run(Sub()

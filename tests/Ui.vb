@@ -152,6 +152,6 @@ Public Module Db
     End Sub
 
     Public Sub AddUser(id As String, username As String, password As String, status As String)
-        Exec("insert into user values(@0, '1234567890121', 'f', 'n', 'a', '0800000000', @1, @2, @3)", id, username, password, status)
+        Exec("insert into user values(@0, '1234567890121', 'f', 'n', 'a', '0800000000', @1, @2, @3)", id, username, WindowsApplication1.code.hash_password(password), status)
     End Sub
 End Module

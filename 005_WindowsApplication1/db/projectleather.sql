@@ -1,6 +1,7 @@
 -- Schema of database projectleather: the tables and columns that the TableAdapters
 -- (ds_report, ds_report_material, projectleatherDataSet) and the forms' SQL use.
--- Loaded by db/setup.sh; the first account is admin / admin1234 (status admin).
+-- Loaded by db/setup.sh; the first account is admin / admin1234 (status admin). Passwords are kept
+-- as code.hash_password makes them: a salt and a PBKDF2 hash.
 CREATE DATABASE IF NOT EXISTS projectleather CHARACTER SET utf8mb4 COLLATE utf8mb4_unicode_ci;
 USE projectleather;
 
@@ -44,7 +45,7 @@ CREATE TABLE IF NOT EXISTS `user` (
   user_add text,
   user_tel varchar(20),
   user_username varchar(50),
-  user_password varchar(50),
+  user_password varchar(100),
   user_status char(20) NOT NULL
 );
 
@@ -93,4 +94,9 @@ CREATE TABLE IF NOT EXISTS material (
 );
 
 INSERT IGNORE INTO `user` (user_id, user_member, user_fname, user_name, user_add, user_tel, user_username, user_password, user_status)
-VALUES ('0001', '1101700230708', 'ผู้ดูแล', 'ระบบ', '-', '0000000000', 'admin', 'admin1234', 'admin');
+VALUES ('0001', '1101700230708', 'ผู้ดูแล', 'ระบบ', '-', '0000000000', 'admin', 'laa6ccjB4Jo8rzVCwmxfXg==:DshgOQ0CwDayTXbepYT2JqEyw90Iyv6WHLfzla7fPUA=', 'admin');
+
+-- A database loaded before passwords were hashed: the column is widened and the first account's
+-- plain admin1234 becomes its hash. Other plain passwords no longer log in until reset on frm_user.
+ALTER TABLE `user` MODIFY user_password varchar(100);
+UPDATE `user` SET user_password = 'laa6ccjB4Jo8rzVCwmxfXg==:DshgOQ0CwDayTXbepYT2JqEyw90Iyv6WHLfzla7fPUA=' WHERE user_id = '0001' AND user_password = 'admin1234';

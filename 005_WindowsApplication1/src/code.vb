@@ -1,3 +1,4 @@
+Imports System.Security.Cryptography
 Imports MySql.Data.MySqlClient
 
 Module code
@@ -38,6 +39,36 @@ Module code
             grid.Columns(i).HeaderText = header(i)
         Next
     End Sub
+    ''' <summary>
+    ''' A password as user.user_password keeps it: a random salt and the password's PBKDF2 (SHA-256)
+    ''' hash, both Base64, joined by ":".
+    ''' </summary>
+    Friend Function hash_password(password As String) As String
+        Dim salt(15) As Byte
+        Using rng As New RNGCryptoServiceProvider
+            rng.GetBytes(salt)
+        End Using
+        Return Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(derive_password(password, salt))
+    End Function
+    ''' <summary>
+    ''' True when password gives the hash that hash_password made for stored.
+    ''' </summary>
+    Friend Function check_password(password As String, stored As String) As Boolean
+        Dim parts() As String = stored.Split(":"c)
+        If parts.Length <> 2 Then Return False
+        Dim expected() As Byte = Convert.FromBase64String(parts(1))
+        Dim actual() As Byte = derive_password(password, Convert.FromBase64String(parts(0)))
+        Dim diff As Integer = expected.Length Xor actual.Length
+        For i As Integer = 0 To Math.Min(expected.Length, actual.Length) - 1
+            diff = diff Or (expected(i) Xor actual(i))
+        Next
+        Return diff = 0
+    End Function
+    Private Function derive_password(password As String, salt() As Byte) As Byte()
+        Using kdf As New Rfc2898DeriveBytes(password, salt, 100000, HashAlgorithmName.SHA256)
+            Return kdf.GetBytes(32)
+        End Using
+    End Function
     'message'
     Friend Sub msg_error(text As String, Optional title As String = "ผิดพลาด")
         MsgBox(text, MsgBoxStyle.Critical, title)

@@ -6,14 +6,13 @@ Public Class frm_login
             Exit Sub
         End If
         connect_open()
-        mysql = "select * from user where user_username = @user_username and user_password = @user_password"
+        mysql = "select * from user where user_username = @user_username"
         DA = New MySql.Data.MySqlClient.MySqlDataAdapter(mysql, cn)
         DA.SelectCommand.Parameters.AddWithValue("@user_username", txt_username.Text)
-        DA.SelectCommand.Parameters.AddWithValue("@user_password", txt_password.Text)
         DS = New DataSet
         DA.Fill(DS, "table")
         Dim dt As DataTable = DS.Tables("table")
-        If dt.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 OrElse Not check_password(txt_password.Text, dt.Rows(0)("user_password").ToString) Then
             msg_error("username หรือ password ไม่ถูกต้อง", "ผิดพลาด")
             Exit Sub
         End If

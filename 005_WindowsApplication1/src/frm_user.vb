@@ -46,7 +46,8 @@ Public Class frm_user
         txt_show_tel_user.Text = dt.Rows(0).Item("user_tel")
         txt_status_user.Text = dt.Rows(0).Item("user_status")
         txt_show_username.Text = dt.Rows(0).Item("user_username")
-        txt_show_password.Text = dt.Rows(0).Item("user_password")
+        ' Only the password's hash is kept; a blank box keeps it as it is.
+        txt_show_password.Text = ""
     End Sub
 
     Public Sub search_user()
@@ -142,7 +143,7 @@ Public Class frm_user
                     code.cmd.Parameters.AddWithValue("user_add", add)
                     code.cmd.Parameters.AddWithValue("user_tel", tel)
                     code.cmd.Parameters.AddWithValue("user_username", username)
-                    code.cmd.Parameters.AddWithValue("user_password", password)
+                    code.cmd.Parameters.AddWithValue("user_password", code.hash_password(password))
                     code.cmd.Parameters.AddWithValue("user_status", status)
 
 
@@ -264,9 +265,9 @@ Public Class frm_user
 
     Private Sub btm_edit_Click(sender As Object, e As EventArgs) Handles btm_edit.Click
         '============================ แก้ไขข้อมูล ==================
-        If txt_show_user_id.Text = "" Or txt_show_user_member.Text = "" Or txt_show_user_fname.Text = "" Or txt_show_name.Text = "" Or txt_show_add_user.Text = "" Or txt_show_tel_user.Text = "" Or txt_status_user.Text = "" Or txt_show_username.Text = "" Or txt_show_password.Text = "" Then
+        If txt_show_user_id.Text = "" Or txt_show_user_member.Text = "" Or txt_show_user_fname.Text = "" Or txt_show_name.Text = "" Or txt_show_add_user.Text = "" Or txt_show_tel_user.Text = "" Or txt_status_user.Text = "" Or txt_show_username.Text = "" Then
             code.msg_error("กรุณากรอกข้อมูลให้ครบ", "ผิดพลาด")
-        ElseIf txt_show_password.Text.Length < 8 Then
+        ElseIf txt_show_password.Text <> "" And txt_show_password.Text.Length < 8 Then
             code.msg_error("กรุณากรอก password อย่างน้อย 8 ตัว", "ผิดพลาด")
         Else
             If code.confirm("คุณต้องการแก้ไขข้อมูลหรือไม่ ? ", "ยืนยัน") = vbNo Then Exit Sub
@@ -274,7 +275,7 @@ Public Class frm_user
             Dim row_value As String = txt_show_user_id.Text
 
             code.connect_open()
-            code.mysql = "update user set user_member = @user_member, user_fname = @user_fname, user_name = @user_name, user_add = @user_add, user_tel = @user_tel, user_username = @user_username, user_password = @user_password, user_status = @user_status where user_id = @user_id"
+            code.mysql = "update user set user_member = @user_member, user_fname = @user_fname, user_name = @user_name, user_add = @user_add, user_tel = @user_tel, user_username = @user_username, user_password = coalesce(@user_password, user_password), user_status = @user_status where user_id = @user_id"
             code.cmd = New MySql.Data.MySqlClient.MySqlCommand(code.mysql, code.cn)
             code.cmd.Parameters.AddWithValue("@user_member", txt_show_user_member.Text)
             code.cmd.Parameters.AddWithValue("@user_fname", txt_show_user_fname.Text)
@@ -282,7 +283,7 @@ Public Class frm_user
             code.cmd.Parameters.AddWithValue("@user_add", txt_show_add_user.Text)
             code.cmd.Parameters.AddWithValue("@user_tel", txt_show_tel_user.Text)
             code.cmd.Parameters.AddWithValue("@user_username", txt_show_username.Text)
-            code.cmd.Parameters.AddWithValue("@user_password", txt_show_password.Text)
+            code.cmd.Parameters.AddWithValue("@user_password", If(txt_show_password.Text = "", CObj(DBNull.Value), code.hash_password(txt_show_password.Text)))
             code.cmd.Parameters.AddWithValue("@user_status", txt_status_user.Text)
             code.cmd.Parameters.AddWithValue("@user_id", row_value)
             If code.cmd.ExecuteNonQuery() >= 1 Then
