@@ -93,10 +93,12 @@ CREATE TABLE IF NOT EXISTS material (
   material_date date NOT NULL
 );
 
+-- The hash of admin1234, for the first account.
+SET @admin_password = 'laa6ccjB4Jo8rzVCwmxfXg==:DshgOQ0CwDayTXbepYT2JqEyw90Iyv6WHLfzla7fPUA=';
 INSERT IGNORE INTO `user` (user_id, user_member, user_fname, user_name, user_add, user_tel, user_username, user_password, user_status)
-VALUES ('0001', '1101700230708', 'ผู้ดูแล', 'ระบบ', '-', '0000000000', 'admin', 'laa6ccjB4Jo8rzVCwmxfXg==:DshgOQ0CwDayTXbepYT2JqEyw90Iyv6WHLfzla7fPUA=', 'admin');
+VALUES ('0001', '1101700230708', 'ผู้ดูแล', 'ระบบ', '-', '0000000000', 'admin', @admin_password, 'admin');
 
 -- A database loaded before passwords were hashed: the column is widened and the first account's
 -- plain admin1234 becomes its hash. Other plain passwords no longer log in until reset on frm_user.
 ALTER TABLE `user` MODIFY user_password varchar(100);
-UPDATE `user` SET user_password = 'laa6ccjB4Jo8rzVCwmxfXg==:DshgOQ0CwDayTXbepYT2JqEyw90Iyv6WHLfzla7fPUA=' WHERE user_id = '0001' AND user_password = 'admin1234';
+UPDATE `user` SET user_password = @admin_password WHERE user_id = '0001' AND user_password = 'admin1234';
